@@ -1,0 +1,389 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Converts one of the boxes hta, htb, htc, htd or Tex8 from days to a mark when ticked, and
+    ''' puts the days back when unticked. Lh keeps the day count from before the conversion. It is
+    ''' one value shared by all five terms, so only the term converted last can be restored.
+    ''' </summary>
+    Private Sub CheckBox8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
+        If CheckBox8.Checked Then
+            Label1.Text = CheckBox8.Text
+
+            Dim total As Integer
+            ' TextBox1 must hold a number when the box is ticked, because this conversion sits
+            ' outside every Try below.
+            frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            ' The radio buttons on frmMain pick the term, and only the branch for the checked one
+            ' changes its box.
+            If frmMain.RadioButton1.Checked Then
+                Try
+                    ' The day count is saved before the box is overwritten further down. Unticking
+                    ' reads it back, so this line must stay ahead of that assignment.
+                    Lh.Text = hta.Text
+                    Dim hta_ = CInt(hta.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    ' "/" divides as Double, and storing into the Integer rounds to the nearest
+                    ' whole number, with halves going to the even one. With max 10: 45 of 90 days
+                    ' gives 5.0, stored as 5; 27 of 180 gives 1.5, stored as 2; 9 of 180 gives
+                    ' 0.5, stored as 0. If the total is 0 days, the result is Infinity or NaN,
+                    ' which overflows the Integer. The Catch then leaves the box holding its day
+                    ' count.
+                    total = hta_ / total_ * maxnumber
+                    hta.Text = total
+                    ' A result rounded down to 0 becomes 1 when the saved day count is above 0, so
+                    ' attending at all always shows at least 1. With 0 days attended the mark
+                    ' stays 0.
+                    If hta.Text = "0" Then
+                        If CInt(Lh.Text) > 0 Then
+                            hta.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton2.Checked Then
+                Try
+                    Lh.Text = htb.Text
+                    Dim hta_ = CInt(htb.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    htb.Text = total
+                    If htb.Text = "0" Then
+                        If CInt(Lh.Text) > 0 Then
+                            htb.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton3.Checked Then
+                Try
+                    Lh.Text = htc.Text
+                    Dim hta_ = CInt(htc.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    htc.Text = total
+                    If htc.Text = "0" Then
+                        If CInt(Lh.Text) > 0 Then
+                            htc.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton4.Checked Then
+                Try
+                    Lh.Text = htd.Text
+                    Dim hta_ = CInt(htd.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    htd.Text = total
+                    If htd.Text = "0" Then
+                        If CInt(Lh.Text) > 0 Then
+                            htd.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton12.Checked Then
+                Try
+                    Lh.Text = Tex8.Text
+                    Dim hta_ = CInt(Tex8.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    Tex8.Text = total
+                    If Tex8.Text = "0" Then
+                        If CInt(Lh.Text) > 0 Then
+                            Tex8.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+
+        End If
+        ' This writes the saved count into the box of the term selected now, not the term selected
+        ' at ticking. If the term changes in between, the count lands in the other term's box.
+        If CheckBox8.Checked = False Then
+            If frmMain.RadioButton1.Checked Then
+                hta.Text = CInt(Lh.Text)
+            End If
+            If frmMain.RadioButton2.Checked Then
+                htb.Text = CInt(Lh.Text)
+            End If
+            If frmMain.RadioButton3.Checked Then
+                htc.Text = CInt(Lh.Text)
+            End If
+            If frmMain.RadioButton4.Checked Then
+                htd.Text = CInt(Lh.Text)
+            End If
+            If frmMain.RadioButton12.Checked Then
+                Tex8.Text = CInt(Lh.Text)
+            End If
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same steps as CheckBox8, applied to rta, rtb, rtc, rtd and Tex9, with Lr keeping the single
+    ''' saved day count.
+    ''' </summary>
+    Private Sub CheckBox9_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
+        If CheckBox9.Checked Then
+            Label1.Text = CheckBox9.Text
+
+            Dim total As Integer
+            frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            If frmMain.RadioButton1.Checked Then
+                Try
+                    ' Must run before the box is overwritten, since unticking restores from Lr.
+                    Lr.Text = rta.Text
+                    Dim hta_ = CInt(rta.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    ' Same rounding as in CheckBox8: 9 of 180 days with max 10 is 0.5, stored as
+                    ' 0, then raised to 1 below.
+                    total = hta_ / total_ * maxnumber
+                    rta.Text = total
+                    If rta.Text = "0" Then
+                        If CInt(Lr.Text) > 0 Then
+                            rta.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton2.Checked Then
+                Try
+                    Lr.Text = rtb.Text
+                    Dim hta_ = CInt(rtb.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    rtb.Text = total
+                    If rtb.Text = "0" Then
+                        If CInt(Lr.Text) > 0 Then
+                            rtb.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton3.Checked Then
+                Try
+                    Lr.Text = rtc.Text
+                    Dim hta_ = CInt(rtc.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    rtc.Text = total
+                    If rtc.Text = "0" Then
+                        If CInt(Lr.Text) > 0 Then
+                            rtc.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton4.Checked Then
+                Try
+                    Lr.Text = rtd.Text
+                    Dim hta_ = CInt(rtd.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    rtd.Text = total
+                    If rtd.Text = "0" Then
+                        If CInt(Lr.Text) > 0 Then
+                            rtd.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton12.Checked Then
+                Try
+                    Lr.Text = Tex9.Text
+                    Dim hta_ = CInt(Tex9.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    Tex9.Text = total
+                    If Tex9.Text = "0" Then
+                        If CInt(Lr.Text) > 0 Then
+                            Tex9.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+
+        End If
+        ' Restores Lr into the box of whichever term is selected at the time of unticking.
+        If CheckBox9.Checked = False Then
+            If frmMain.RadioButton1.Checked Then
+                rta.Text = CInt(Lr.Text)
+            End If
+            If frmMain.RadioButton2.Checked Then
+                rtb.Text = CInt(Lr.Text)
+            End If
+            If frmMain.RadioButton3.Checked Then
+                rtc.Text = CInt(Lr.Text)
+            End If
+            If frmMain.RadioButton4.Checked Then
+                rtd.Text = CInt(Lr.Text)
+            End If
+            If frmMain.RadioButton12.Checked Then
+                Tex9.Text = CInt(Lr.Text)
+            End If
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same steps as CheckBox8, applied to sta, stb, stc, std and Tex10, with Ls keeping the single
+    ''' saved day count.
+    ''' </summary>
+    Private Sub CheckBox10_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
+        If CheckBox10.Checked Then
+            Label1.Text = CheckBox10.Text
+
+            Dim total As Integer
+            frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            If frmMain.RadioButton1.Checked Then
+                Try
+                    ' Must run before the box is overwritten, since unticking restores from Ls.
+                    Ls.Text = sta.Text
+                    Dim hta_ = CInt(sta.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    ' Same rounding as in CheckBox8. A total of 0 days overflows the Integer, and
+                    ' the box keeps its days.
+                    total = hta_ / total_ * maxnumber
+                    sta.Text = total
+                    If sta.Text = "0" Then
+                        If CInt(Ls.Text) > 0 Then
+                            sta.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+
+            If frmMain.RadioButton2.Checked Then
+                Try
+                    Ls.Text = stb.Text
+                    Dim hta_ = CInt(stb.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    stb.Text = total
+                    If stb.Text = "0" Then
+                        If CInt(Ls.Text) > 0 Then
+                            stb.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton3.Checked Then
+                Try
+                    Ls.Text = stc.Text
+                    Dim hta_ = CInt(stc.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    stc.Text = total
+                    If stc.Text = "0" Then
+                        If CInt(Ls.Text) > 0 Then
+                            stc.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton4.Checked Then
+                Try
+                    Ls.Text = std.Text
+                    Dim hta_ = CInt(std.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    std.Text = total
+                    If std.Text = "0" Then
+                        If CInt(Ls.Text) > 0 Then
+                            std.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+            If frmMain.RadioButton12.Checked Then
+                Try
+                    Ls.Text = Tex10.Text
+                    Dim hta_ = CInt(Tex10.Text)  'Days HERE
+                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim maxnumber = CInt(Label2.Text) 'Max Number
+                    total = hta_ / total_ * maxnumber
+                    Tex10.Text = total
+                    If Tex10.Text = "0" Then
+                        If CInt(Ls.Text) > 0 Then
+                            Tex10.Text = "1"
+                        End If
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+            End If
+
+        End If
+        ' Restores Ls into the box of whichever term is selected at the time of unticking.
+        If CheckBox10.Checked = False Then
+            If frmMain.RadioButton1.Checked Then
+                sta.Text = CInt(Ls.Text)
+            End If
+            If frmMain.RadioButton2.Checked Then
+                stb.Text = CInt(Ls.Text)
+            End If
+            If frmMain.RadioButton3.Checked Then
+                stc.Text = CInt(Ls.Text)
+            End If
+            If frmMain.RadioButton4.Checked Then
+                std.Text = CInt(Ls.Text)
+            End If
+            If frmMain.RadioButton12.Checked Then
+                Tex10.Text = CInt(Ls.Text)
+            End If
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,412 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Ticking rescales the selected term's field from the maximum in TextBox1 to the one in
+    ''' Label2, and unticking writes back the saved original. The term checks are separate Ifs, and
+    ''' Lar holds one value, so it can carry the original of only one term between tick and untick.
+    ''' </summary>
+    Private Sub CheckBox11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
+
+        If CheckBox11.Checked = True Then
+            Label1.Text = CheckBox11.Text
+            ' This runs before any Try, so an empty or non-numeric TextBox1 throws here and no
+            ' field is rescaled.
+            frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            If frmMain.RadioButton1.Checked = True Then
+                Try
+                    ' The original is saved before any parsing. If a later conversion throws, the
+                    ' empty Catch leaves the field unchanged while Lar already holds its text.
+                    Me.Lar.Text = ata.Text
+                    Dim obtained As Integer = Me.ata.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    ' Dividing with / gives a Double, and assigning it to an Integer rounds to
+                    ' nearest with ties to even. For example, 7 of 20 rescaled to 10 is 3.5 and is
+                    ' stored as 4, while 5 of 20 rescaled to 10 is 2.5 and is stored as 2. A zero
+                    ' TextBox1 makes the quotient infinite or NaN, so the conversion throws and
+                    ' the field keeps its value.
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.ata.Text = scaled
+                    ' Text is compared with "0" right after an Integer was written to it, so it
+                    ' reads exactly "0" here. For example, 1 of 40 rescaled to 10 is 0.25 and is
+                    ' stored as 0, then raised to 1 because the saved original is above zero. A
+                    ' zero or negative original stays as computed.
+                    If Me.ata.Text = "0" Then
+                        If CInt(Me.Lar.Text) > 0 Then
+                            Me.ata.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                Try
+                    Me.Lar.Text = atb.Text
+                    Dim obtained As Integer = Me.atb.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.atb.Text = scaled
+                    If Me.atb.Text = "0" Then
+                        If CInt(Me.Lar.Text) > 0 Then
+                            Me.atb.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                Try
+                    Me.Lar.Text = Me.atc.Text
+                    Dim obtained As Integer = Me.atc.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.atc.Text = scaled
+                    If Me.atc.Text = "0" Then
+                        If CInt(Me.Lar.Text) > 0 Then
+                            Me.atc.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                Try
+                    Me.Lar.Text = Me.atd.Text
+                    Dim obtained As Integer = Me.atd.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.atd.Text = scaled
+                    If Me.atd.Text = "0" Then
+                        If CInt(Me.Lar.Text) > 0 Then
+                            Me.atd.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            ' RadioButton12 pairs with Tex11, the fifth field of this option.
+            If frmMain.RadioButton12.Checked = True Then
+                Try
+                    Me.Lar.Text = Me.Tex11.Text
+                    Dim obtained As Integer = Me.Tex11.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.Tex11.Text = scaled
+                    If Me.Tex11.Text = "0" Then
+                        If CInt(Me.Lar.Text) > 0 Then
+                            Me.Tex11.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+
+            End If
+        End If
+
+        If CheckBox11.Checked = False Then
+
+            If frmMain.RadioButton1.Checked = True Then
+                ' This writes into the field of the term selected now, not the one selected when
+                ' the box was ticked. If the term changed in between, the saved value lands in the
+                ' other term's field. CInt here is outside any Try, so a non-numeric saved text
+                ' throws out of the handler.
+                Me.ata.Text = CInt(Me.Lar.Text)
+
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                Me.atb.Text = CInt(Me.Lar.Text)
+
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                Me.atc.Text = CInt(Me.Lar.Text)
+
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                Me.atd.Text = CInt(Me.Lar.Text)
+
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Me.Tex11.Text = CInt(Me.Lar.Text)
+
+            End If
+
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as CheckBox11_CheckedChanged, applied to q1 to q4 and Tex12 with Laco as the
+    ''' saved copy.
+    ''' </summary>
+    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
+
+        If CheckBox12.Checked = True Then
+            Label1.Text = CheckBox12.Text
+            frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            If frmMain.RadioButton1.Checked = True Then
+                Try
+                    Me.Laco.Text = q1.Text
+                    Dim obtained As Integer = Me.q1.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.q1.Text = scaled
+                    If Me.q1.Text = "0" Then
+                        If CInt(Me.Laco.Text) > 0 Then
+                            Me.q1.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                Try
+                    Me.Laco.Text = q2.Text
+                    Dim obtained As Integer = Me.q2.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.q2.Text = scaled
+                    If Me.q2.Text = "0" Then
+                        If CInt(Me.Laco.Text) > 0 Then
+                            Me.q2.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                Try
+                    Me.Laco.Text = Me.q3.Text
+                    Dim obtained As Integer = Me.q3.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.q3.Text = scaled
+                    If Me.q3.Text = "0" Then
+                        If CInt(Me.Laco.Text) > 0 Then
+                            Me.q3.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                Try
+                    Me.Laco.Text = q4.Text
+                    Dim obtained As Integer = Me.q4.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.q4.Text = scaled
+                    If Me.q4.Text = "0" Then
+                        If CInt(Me.Laco.Text) > 0 Then
+                            Me.q4.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Try
+                    Me.Laco.Text = Me.Tex12.Text
+                    Dim obtained As Integer = Me.Tex12.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.Tex12.Text = scaled
+                    If Me.Tex12.Text = "0" Then
+                        If CInt(Me.Laco.Text) > 0 Then
+                            Me.Tex12.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+
+            End If
+        End If
+
+        If CheckBox12.Checked = False Then
+
+            If frmMain.RadioButton1.Checked = True Then
+                Me.q1.Text = CInt(Me.Laco.Text)
+
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                Me.q2.Text = CInt(Me.Laco.Text)
+
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                Me.q3.Text = CInt(Me.Laco.Text)
+
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                Me.q4.Text = CInt(Me.Laco.Text)
+
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Me.Tex12.Text = CInt(Me.Laco.Text)
+
+            End If
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as CheckBox11_CheckedChanged, applied to mta to mtd and Tex1 with Lm as the saved
+    ''' copy.
+    ''' </summary>
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked = True Then
+            Label1.Text = CheckBox1.Text
+            frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            If frmMain.RadioButton1.Checked = True Then
+                Try
+                    Me.Lm.Text = Me.mta.Text
+                    Dim obtained As Integer = Me.mta.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.mta.Text = scaled
+                    If Me.mta.Text = "0" Then
+                        If CInt(Me.Lm.Text) > 0 Then
+                            Me.mta.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                Try
+                    Me.Lm.Text = Me.mtb.Text
+                    Dim obtained As Integer = Me.mtb.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.mtb.Text = scaled
+                    If Me.mtb.Text = "0" Then
+                        If CInt(Me.Lm.Text) > 0 Then
+                            Me.mtb.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                Try
+                    Me.Lm.Text = Me.mtc.Text
+                    Dim obtained As Integer = Me.mtc.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.mtc.Text = scaled
+                    If Me.mtc.Text = "0" Then
+                        If CInt(Me.Lm.Text) > 0 Then
+                            Me.mtc.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                Try
+                    Me.Lm.Text = Me.mtd.Text
+                    Dim obtained As Integer = Me.mtd.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.mtd.Text = scaled
+                    If Me.mtd.Text = "0" Then
+                        If CInt(Me.Lm.Text) > 0 Then
+                            Me.mtd.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Try
+                    Me.Lm.Text = Me.Tex1.Text
+                    Dim obtained As Integer = Me.Tex1.Text
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim chs As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * chs
+                    Me.Tex1.Text = scaled
+                    If Me.Tex1.Text = "0" Then
+                        If CInt(Me.Lm.Text) > 0 Then
+                            Me.Tex1.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+
+                End Try
+
+
+            End If
+        End If
+
+        If CheckBox1.Checked = False Then
+
+            If frmMain.RadioButton1.Checked = True Then
+                Me.mta.Text = CInt(Me.Lm.Text)
+
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                Me.mtb.Text = CInt(Me.Lm.Text)
+
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                Me.mtc.Text = CInt(Me.Lm.Text)
+
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                Me.mtd.Text = CInt(Me.Lm.Text)
+
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Me.Tex1.Text = CInt(Me.Lm.Text)
+
+            End If
+
+        End If
+
+    End Sub
+
+End Class

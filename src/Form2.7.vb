@@ -1,0 +1,420 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Ticking CheckBox2 rescales the selected term's mark in eta..etd or Tex2 from TextBox1's
+    ''' out-of total to Label2's target total. Unticking writes back the mark saved in Le. Each
+    ''' frmMain term button is tested separately, so every checked one is processed.
+    ''' </summary>
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+
+        If CheckBox2.Checked = True Then
+
+            Label1.Text = CheckBox2.Text
+            ' TextBox1 is converted outside any Try, so a blank or non-numeric out-of total raises
+            ' here before any mark changes. CInt also rounds a decimal total, e.g. "12.5" shows as
+            ' 12.
+            frmMain.Label6.Text = CInt(TextBox1.Text)
+
+            If frmMain.RadioButton1.Checked = True Then
+                Try
+                    ' The original text is saved before any conversion so that unticking can
+                    ' restore it. Le holds one value for the subject, not one per term, so
+                    ' changing the selected term between tick and untick restores into the newly
+                    ' selected term's box.
+                    Le.Text = eta.Text
+                    ' Each text converts to Integer with rounding, so a fractional mark or total
+                    ' is rounded before scaling. A blank or non-numeric value throws, and the
+                    ' empty Catch leaves the mark as it was.
+                    Dim Hr As Integer = eta.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    ' / is floating-point division, so the ratio is not truncated. The Double
+                    ' result rounds to the nearest integer, with halves going to the even number.
+                    ' For example, mark 7 out of 20 scaled to 50 is 17.5, which becomes 18; mark 5
+                    ' out of 20 scaled to 10 is 2.5, which becomes 2. An out-of total of 0 yields
+                    ' Infinity or NaN, whose conversion throws and is swallowed below.
+                    Dim Res As Integer = Hr / Tow * Tag
+                    eta.Text = Res
+
+                    ' This keeps a nonzero mark from vanishing through rounding: 1 out of 100
+                    ' scaled to 20 is 0.2, which rounds to 0 and is shown as 1. A zero or negative
+                    ' original keeps the computed value.
+                    If eta.Text = "0" Then
+                        If CInt(Le.Text) > 0 Then
+                            eta.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+
+
+            If frmMain.RadioButton2.Checked = True Then
+                Try
+                    Le.Text = etb.Text
+                    Dim Hr As Integer = etb.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    etb.Text = Res
+
+                    If etb.Text = "0" Then
+                        If CInt(Le.Text) > 0 Then
+                            etb.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+
+            If frmMain.RadioButton3.Checked = True Then
+                Try
+                    Le.Text = etc.Text
+                    Dim Hr As Integer = etc.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    etc.Text = Res
+
+                    If etc.Text = "0" Then
+                        If CInt(Le.Text) > 0 Then
+                            etc.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+
+            End If
+
+
+            If frmMain.RadioButton4.Checked = True Then
+                Try
+                    Le.Text = etd.Text
+                    Dim Hr As Integer = etd.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    etd.Text = Res
+
+                    If etd.Text = "0" Then
+                        If CInt(Le.Text) > 0 Then
+                            etd.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+            ' These are the same steps for the term selected by RadioButton12, whose mark is in
+            ' Tex2.
+            If frmMain.RadioButton12.Checked = True Then
+                Try
+                    Le.Text = Tex2.Text
+                    Dim Hr As Integer = Tex2.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    Tex2.Text = Res
+
+                    If Tex2.Text = "0" Then
+                        If CInt(Le.Text) > 0 Then
+                            Tex2.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+        End If
+
+
+        ' Unticking needs Le to hold a number from an earlier tick, because this conversion is
+        ' outside any Try. A fractional original comes back rounded.
+        If CheckBox2.Checked = False Then
+            If frmMain.RadioButton1.Checked = True Then
+                eta.Text = CInt(Le.Text)
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                etb.Text = CInt(Le.Text)
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                etc.Text = CInt(Le.Text)
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                etd.Text = CInt(Le.Text)
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Tex2.Text = CInt(Le.Text)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This works as CheckBox2 does, for the marks in kta..ktd and Tex3, with the original saved in
+    ''' Lk. Each checkbox has its own save label, so the subjects can be ticked and unticked
+    ''' independently.
+    ''' </summary>
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        If CheckBox3.Checked = True Then
+
+            Label1.Text = CheckBox3.Text
+            frmMain.Label6.Text = CInt(TextBox1.Text)
+
+            If frmMain.RadioButton1.Checked = True Then
+                Try
+                    ' Lk holds one saved value for the subject, not one per term, so the restore
+                    ' goes to whichever term is selected at untick time.
+                    Lk.Text = kta.Text
+                    Dim Hr As Integer = kta.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    ' The rounding is the same as in CheckBox2: mark 7 out of 20 scaled to 50
+                    ' gives 17.5, which becomes 18.
+                    Dim Res As Integer = Hr / Tow * Tag
+                    kta.Text = Res
+
+                    If kta.Text = "0" Then
+                        If CInt(Lk.Text) > 0 Then
+                            kta.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+
+
+            If frmMain.RadioButton2.Checked = True Then
+                Try
+                    Lk.Text = ktb.Text
+                    Dim Hr As Integer = ktb.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    ktb.Text = Res
+
+                    If ktb.Text = "0" Then
+                        If CInt(Lk.Text) > 0 Then
+                            ktb.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+
+            If frmMain.RadioButton3.Checked = True Then
+                Try
+                    Lk.Text = ktc.Text
+                    Dim Hr As Integer = ktc.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    ktc.Text = Res
+
+                    If ktc.Text = "0" Then
+                        If CInt(Lk.Text) > 0 Then
+                            ktc.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+
+            End If
+
+
+            If frmMain.RadioButton4.Checked = True Then
+                Try
+                    Lk.Text = ktd.Text
+                    Dim Hr As Integer = ktd.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    ktd.Text = Res
+
+                    If ktd.Text = "0" Then
+                        If CInt(Lk.Text) > 0 Then
+                            ktd.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Try
+                    Lk.Text = Tex3.Text
+                    Dim Hr As Integer = Tex3.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    Tex3.Text = Res
+
+                    If Tex3.Text = "0" Then
+                        If CInt(Lk.Text) > 0 Then
+                            Tex3.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+        End If
+
+
+        ' Lk must hold a number from an earlier tick, because this conversion is outside any Try.
+        If CheckBox3.Checked = False Then
+            If frmMain.RadioButton1.Checked = True Then
+                kta.Text = CInt(Lk.Text)
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                ktb.Text = CInt(Lk.Text)
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                ktc.Text = CInt(Lk.Text)
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                ktd.Text = CInt(Lk.Text)
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Tex3.Text = CInt(Lk.Text)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This works as CheckBox2 does, for the marks in cta..ctd and Tex4, with the original saved in
+    ''' Lc.
+    ''' </summary>
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
+        If CheckBox4.Checked = True Then
+
+            Label1.Text = CheckBox4.Text
+            frmMain.Label6.Text = CInt(TextBox1.Text)
+
+            If frmMain.RadioButton1.Checked = True Then
+                Try
+                    ' Lc holds one saved value for the subject, not one per term, so the restore
+                    ' goes to whichever term is selected at untick time.
+                    Lc.Text = cta.Text
+                    Dim Hr As Integer = cta.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    cta.Text = Res
+
+                    If cta.Text = "0" Then
+                        If CInt(Lc.Text) > 0 Then
+                            cta.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+
+
+            If frmMain.RadioButton2.Checked = True Then
+                Try
+                    Lc.Text = ctb.Text
+                    Dim Hr As Integer = ctb.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    ctb.Text = Res
+
+                    If ctb.Text = "0" Then
+                        If CInt(Lc.Text) > 0 Then
+                            ctb.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+
+            If frmMain.RadioButton3.Checked = True Then
+                Try
+                    Lc.Text = ctc.Text
+                    Dim Hr As Integer = ctc.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    ctc.Text = Res
+
+                    If ctc.Text = "0" Then
+                        If CInt(Lc.Text) > 0 Then
+                            ctc.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+
+            End If
+
+            If frmMain.RadioButton4.Checked = True Then
+                Try
+                    Lc.Text = ctd.Text
+                    Dim Hr As Integer = ctd.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    ctd.Text = Res
+
+                    If ctd.Text = "0" Then
+                        If CInt(Lc.Text) > 0 Then
+                            ctd.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Try
+                    Lc.Text = Tex4.Text
+                    Dim Hr As Integer = Tex4.Text
+                    Dim Tow As Integer = TextBox1.Text
+                    Dim Tag As Integer = Label2.Text
+
+                    Dim Res As Integer = Hr / Tow * Tag
+                    Tex4.Text = Res
+
+                    If Tex4.Text = "0" Then
+                        If CInt(Lc.Text) > 0 Then
+                            Tex4.Text = "1"
+                        End If
+                    End If
+                Catch ex As Exception
+                End Try
+
+            End If
+        End If
+
+
+        ' Lc must hold a number from an earlier tick, because this conversion is outside any Try.
+        If CheckBox4.Checked = False Then
+            If frmMain.RadioButton1.Checked = True Then
+                cta.Text = CInt(Lc.Text)
+            End If
+            If frmMain.RadioButton2.Checked = True Then
+                ctb.Text = CInt(Lc.Text)
+            End If
+            If frmMain.RadioButton3.Checked = True Then
+                ctc.Text = CInt(Lc.Text)
+            End If
+            If frmMain.RadioButton4.Checked = True Then
+                ctd.Text = CInt(Lc.Text)
+            End If
+            If frmMain.RadioButton12.Checked = True Then
+                Tex4.Text = CInt(Lc.Text)
+            End If
+        End If
+    End Sub
+End Class
