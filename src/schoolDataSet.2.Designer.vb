@@ -1000,7 +1000,7 @@ Partial Public Class schoolDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub AddschoolRow(ByVal row As schoolRow)
+        Public Overloads Sub AddschoolRow(ByVal row As schoolRow)
             Me.Rows.Add(row)
         End Sub
         
