@@ -253,7 +253,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
-        Deleting.Show()
+        Form1.Show()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -314,7 +314,7 @@ Partial Public Class frmMain
         Try
             Dim dsPupils1 As DataSet = SchoolData.schoolData.DataModule.GetNewPupil()
 
-            Dim PupilFrm As New frmPupil
+            Dim PupilFrm As New Form2
             PupilFrm.MainForm = Me
             PupilFrm.LoadData(dsPupils1)
             PupilFrm.Show()
