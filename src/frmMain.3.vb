@@ -16,11 +16,7 @@ Partial Public Class frmMain
         ' columns.
         dtpupil.MappingName = "school"
         dtpupil.AlternatingBackColor = Color.AliceBlue
-        Dim id As New DataGridTextBoxColumn
-        id.MappingName = "id"
-        id.HeaderText = "ID"
-        id.Width = 30
-        dtpupil.GridColumnStyles.Add(id)
+        ' One style per column: Mono refuses a second style for "ID" under the name "id".
         Dim adm As New DataGridTextBoxColumn
         adm.MappingName = "ID"
         adm.HeaderText = "Admssion Number"
