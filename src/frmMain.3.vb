@@ -588,6 +588,18 @@ Partial Public Class frmMain
 
     End Sub
 
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        ' The year and term choosers open only for the login password.
+        If TextBox6.Text = PasswordTextBox.Text Then
+            GroupBox7.Visible = False
+            ComboBox1.Visible = True
+            ComboBox2.Visible = True
+        Else
+            MsgBox("Wrong login password")
+        End If
+        TextBox6.Text = ""
+    End Sub
+
     Private Sub ChangeResetCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeResetCodeToolStripMenuItem.Click
         Tmanage.Visible = True
         Tmanage.Focus()

@@ -239,6 +239,72 @@ Partial Public Class frmMain
 
     End Sub
 
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        ' Commits the cell and the row being edited before the changes are written.
+        DataGridView1.EndEdit()
+        Me.BindingContext(DataGridView1.DataSource, DataGridView1.DataMember).EndCurrentEdit()
+        Try
+            SchoolData.schoolData.DataModule.Savepupils(dsPupils)
+            hasChanged = False
+        Catch ex As Exception
+            MsgBox("Data not saved, " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        If hasChanged = True Then
+            If MsgBox("Your changes have not been saved, are you sure you want to exit?", MsgBoxStyle.YesNo, "Unsaved changes detected!!") = MsgBoxResult.No Then Exit Sub
+        End If
+        hasChanged = False
+        GroupBox6.Visible = False
+        btnxstudent.Enabled = True
+        btexam.Enabled = True
+        AcademicsToolStripMenuItem.Enabled = True
+        DeleterecordsToolStripMenuItem.Enabled = True
+        ' The main list takes back dsPupils.
+        LoadData()
+    End Sub
+
+    ''' <summary>
+    ''' The stream filters of streams 5 and 6, as RadioButton6 to RadioButton9 filter the others.
+    ''' </summary>
+    Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged, RadioButton11.CheckedChanged
+        Dim stream As RadioButton = CType(sender, RadioButton)
+        If stream.Checked = True Then
+            TextBox4.Text = TextBox3.Text & stream.Text
+            If hasChanged = True Then
+                If MsgBox("Your changes have not been saved, are you sure you want to exit?", MsgBoxStyle.YesNo, "Unsaved changes detected!!") = MsgBoxResult.No Then
+                    stream.Checked = False
+                    Exit Sub
+                End If
+            End If
+            Try
+                DataGridView1.Enabled = True
+                With dsPupils.Tables("school")
+                    .DefaultView.RowFilter = "stream like '" & Replace(TextBox4.Text, "'", "''") & "%'"
+                    CheckBox1.Enabled = True
+                    DataGridView1.DataSource = .DefaultView
+                End With
+                DataGridView1.Columns(1).Frozen = True
+                DataGridView1.Columns(0).ReadOnly = True
+                DataGridView1.Columns(3).ReadOnly = True
+                DataGridView1.Columns(4).ReadOnly = True
+                DataGridView1.Columns(0).HeaderText = "ADM NO."
+                DataGridView1.Columns(1).HeaderText = "NAME"
+                DataGridView1.Columns(2).HeaderText = "GENDER"
+                DataGridView1.Columns(3).HeaderText = "CLASS"
+                DataGridView1.Columns(4).HeaderText = "STREAM"
+                DataGridView1.Columns(5).HeaderText = "HOUSE"
+                DataGridView1.Columns(6).HeaderText = "CLUBS"
+                DataGridView1.Columns(7).HeaderText = "PARENTNAME"
+                DataGridView1.Columns(8).HeaderText = "KCPEMARKS"
+                DataGridView1.Columns(9).HeaderText = "FEE BALANCE"
+            Catch ex As Exception
+            End Try
+            hasChanged = False
+        End If
+    End Sub
+
     Private Sub ComboBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
         Try
 

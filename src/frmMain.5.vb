@@ -181,6 +181,101 @@ Partial Public Class frmMain
     End Sub
 
 
+    ''' <summary>
+    ''' Pastes the table text on the clipboard, rows of tab-separated cells as Word or Excel copy
+    ''' them. New students (RadioButton13) go into DataGridView2, in its column order, in the class
+    ''' and stream chosen. The other options fill DataGridView1 from their column rightwards and
+    ''' from the current row down, never past the rows shown; the admission number, class and
+    ''' stream columns keep their values.
+    ''' </summary>
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Dim lines() As String = Clipboard.GetText().TrimEnd(ControlChars.Cr, ControlChars.Lf).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+        Try
+            If RadioButton13.Checked = True Then
+                LoaWa()
+                With dsPupils.Tables("school")
+                    For Each line As String In lines
+                        Dim cells() As String = line.Split(ControlChars.Tab)
+                        Dim row As DataRow = .NewRow()
+                        For c As Integer = 0 To Math.Min(cells.Length, .Columns.Count) - 1
+                            If cells(c).Trim() <> "" Then row(c) = cells(c).Trim()
+                        Next
+                        row("Form") = TextBox3.Text
+                        row("stream") = TextBox4.Text
+                        .Rows.Add(row)
+                    Next
+                End With
+                Button12.Enabled = True
+            Else
+                ' The grid column that each option names: name 1, gender 2, house 5, clubs 6,
+                ' parent names 7, KCPE marks 8, fee balance 9.
+                Dim options() As RadioButton = {Nothing, RadioButton15, RadioButton14, Nothing, Nothing, RadioButton17, RadioButton16, RadioButton18, RadioButton19, RadioButton20}
+                Dim first As Integer = Array.FindIndex(options, Function(o) o IsNot Nothing AndAlso o.Checked)
+                If first < 0 OrElse DataGridView1.CurrentCell Is Nothing Then Exit Sub
+                Dim r As Integer = DataGridView1.CurrentCell.RowIndex
+                For Each line As String In lines
+                    If r >= DataGridView1.Rows.Count OrElse DataGridView1.Rows(r).IsNewRow Then Exit For
+                    Dim cells() As String = line.Split(ControlChars.Tab)
+                    ' Fee balance takes one column; the others run up to the KCPE marks.
+                    For c As Integer = 0 To Math.Min(cells.Length, If(first = 9, 1, 9 - first)) - 1
+                        If Not DataGridView1.Columns(first + c).ReadOnly Then DataGridView1.Rows(r).Cells(first + c).Value = cells(c).Trim()
+                    Next
+                    r = r + 1
+                Next
+                hasChanged = True
+            End If
+        Catch ex As Exception
+            MsgBox("The copied table does not fit: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        DataGridView2.EndEdit()
+        Try
+            SchoolData.schoolData.DataModule.Savepupils(dsPupils)
+        Catch ex As Exception
+            MsgBox("Data not saved, admission number in use or missing: " & ex.Message)
+            Exit Sub
+        End Try
+        ' Back to the students' details, which now hold the pasted students.
+        RadioButton13.Checked = False
+        DataGridView2.Visible = False
+        Button12.Visible = False
+        Button13.Visible = False
+        Button9.Visible = True
+        Button10.Visible = True
+        LoadDSE()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the rows shown in DataGridView1, under their headers, to an Excel workbook in the
+    ''' user's documents, named after the class stream shown.
+    ''' </summary>
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Dim file As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "STUDENTS " & TextBox4.Text & ".xls")
+        Try
+            Dim xlApp As New Excel.Application
+            Dim xlBook As Excel.Workbook = xlApp.Workbooks.Add()
+            Dim xlSheet As Excel.Worksheet = CType(xlBook.Worksheets(1), Excel.Worksheet)
+            For c As Integer = 0 To DataGridView1.Columns.Count - 1
+                xlSheet.Cells(1, c + 1) = DataGridView1.Columns(c).HeaderText
+            Next
+            For r As Integer = 0 To DataGridView1.Rows.Count - 1
+                If Not DataGridView1.Rows(r).IsNewRow Then
+                    For c As Integer = 0 To DataGridView1.Columns.Count - 1
+                        xlSheet.Cells(r + 2, c + 1) = DataGridView1.Rows(r).Cells(c).Value
+                    Next
+                End If
+            Next
+            xlBook.SaveAs(file)
+            xlBook.Close()
+            xlApp.Quit()
+            MsgBox("Exported to " & file)
+        Catch ex As Exception
+            MsgBox("Not exported: " & ex.Message)
+        End Try
+    End Sub
+
 #End Region
    
 End Class
