@@ -84,6 +84,7 @@ Partial Public Class Form2
             Tex10.DataBindings.Add(New Binding("Text", ds, "school.stg"))
             Tex11.DataBindings.Add(New Binding("Text", ds, "school.atg"))
             Tex12.DataBindings.Add(New Binding("Text", ds, "school.pg"))
+            UpdateOnChange(Me)
 
         Catch ex As Exception
         End Try

@@ -4,6 +4,7 @@ Public Class Form4
         Me.TexaminTableAdapter.Fill(Me.Database3DataSet3.texamin)
         Me.TsubjectsTableAdapter.Fill(Me.Database3DataSet1.tsubjects)
         Me.MentsaTableAdapter.Fill(Me.Database2DataSet1.mentsa)
+        UpdateOnChange(Me)
         Me.TextB1.Text = frmMain.Cave6TextBox.Text
         Me.TexG.Text = frmMain.St7TextBox.Text
         Me.Texmotto.Text = frmMain.Vgd1TextBox.Text

@@ -4,6 +4,7 @@ Partial Class frmMain
     Public Sub New()
         hasChanged = False
         InitializeComponent()
+        UpdateOnChange(Me)
     End Sub
 
     'Form overrides dispose to clean up the component list.
