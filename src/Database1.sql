@@ -27,6 +27,8 @@ CREATE TABLE [sphot] (
   [spics] IMAGE,
   [rtpi] INTEGER PRIMARY KEY AUTOINCREMENT
 );
+-- The reference row (0) that the delete screen's photo pass starts from.
+INSERT INTO [sphot] ([idf]) VALUES ('0');
 
 CREATE TABLE [posted] (
   [clove] NVARCHAR(100),

@@ -39,6 +39,8 @@ CREATE TABLE [verperf] (
   [ik12] NVARCHAR(100),
   [lkjh] INTEGER PRIMARY KEY AUTOINCREMENT
 );
+-- The reference row (0) that the delete screen's performance pass starts from.
+INSERT INTO [verperf] ([ik1]) VALUES ('0');
 
 CREATE TABLE [texamin] (
   [exa1] NVARCHAR(100),

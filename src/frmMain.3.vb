@@ -464,6 +464,7 @@ Partial Public Class frmMain
                 strm.Close()
 
                 'uspdateimage
+                CType(WnformaBindingSource.Current, DataRowView)("imag") = imgdata
                 WnformaBindingSource.EndEdit()
 
                 ' Saves what WnformaBindingSource holds after EndEdit.

@@ -30,13 +30,13 @@ Public Class DatabaseTests
         Next
         Assert.Equal(2, manager.UpdateAll(ds))
         adapter.Fill(ds.verperf)
-        ds.verperf(0)("ik4") = "JANE"
-        ds.verperf(1).Delete()
+        ds.verperf.Select("ik1 = '5'")(0)("ik4") = "JANE"
+        ds.verperf.Select("ik1 = '6'")(0).Delete()
         Assert.Equal(2, manager.UpdateAll(ds))
 
         Dim again As New Database3DataSet2()
         adapter.Fill(again.verperf)
-        Assert.Equal(1, again.verperf.Count)
-        Assert.Equal("JANE", again.verperf(0)("ik4"))
+        Assert.Equal({"0", "5"}, From row In again.verperf Select CStr(row("ik1")))
+        Assert.Equal("JANE", again.verperf.Select("ik1 = '5'")(0)("ik4"))
     End Sub
 End Class

@@ -7,10 +7,10 @@ Friend Module Ui
 
     ''' <summary>
     ''' Runs a test on a thread of its own (STA, as Windows Forms wants), so that it starts with
-    ''' fresh databases, fresh default forms and no window of another test.
+    ''' fresh databases (unless fresh is False), fresh default forms and no window of another test.
     ''' </summary>
-    Friend Sub Run(ByVal test As Action)
-        TestData.Reset()
+    Friend Sub Run(ByVal test As Action, Optional ByVal fresh As Boolean = True)
+        If fresh Then TestData.Reset()
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim worker As New Thread(Sub()
                                      Try
@@ -68,6 +68,27 @@ Friend Module Ui
             Pump()
         End Using
     End Sub
+
+    ''' <summary>A small picture file for the photo screens to upload.</summary>
+    Friend Function Picture(ByVal color As Drawing.Color) As String
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "SchoolApp " & color.Name & ".bmp")
+        Using image As New Drawing.Bitmap(4, 4)
+            Using g As Drawing.Graphics = Drawing.Graphics.FromImage(image)
+                g.Clear(color)
+            End Using
+            image.Save(file, Drawing.Imaging.ImageFormat.Bmp)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>Answers an open-file dialog (Mono's window for it) with this file.</summary>
+    Friend Function PickFile(ByVal file As String) As Action(Of Form)
+        Return Sub(window)
+                   Dim name As ComboBox = window.Controls.OfType(Of ComboBox)().First(Function(box) box.GetType() Is GetType(ComboBox) AndAlso Not box.Text.Contains("*."))
+                   name.Text = file
+                   window.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open").PerformClick()
+               End Sub
+    End Function
 End Module
 
 ''' <summary>
