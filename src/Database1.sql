@@ -27,8 +27,8 @@ CREATE TABLE [sphot] (
   [spics] IMAGE,
   [rtpi] INTEGER PRIMARY KEY AUTOINCREMENT
 );
--- The reference row (0) that the delete screen's photo pass starts from.
-INSERT INTO [sphot] ([idf]) VALUES ('0');
+-- The reference row (0) that the delete screen's photo pass starts from, with a blank picture.
+INSERT INTO [sphot] ([idf], [spics]) VALUES ('0', X'89504E470D0A1A0A0000000D494844520000001000000010080200000090916836000000144944415478DA63F84F226018D530AA61F86A0000AFADFD1F6DE8A0CA0000000049454E44AE426082');
 
 CREATE TABLE [posted] (
   [clove] NVARCHAR(100),

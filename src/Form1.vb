@@ -121,7 +121,7 @@ Public Class Form1
                             If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
                                 Me.Label4.Text = CInt(Me.Label2.Text)
                             Else
-                                frmMain.SphotDataGridView.Rows.RemoveAt(ido)
+                                frmMain.SphotBindingSource.RemoveAt(ido)
                                 Try
                                     ' After RemoveAt, the next row moves into index ido. Stepping
                                     ' back lets Next visit it. For example, removing row 3 sets
@@ -177,7 +177,7 @@ Public Class Form1
                         If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
                             Me.Label4.Text = CInt(Me.Label2.Text)
                         Else
-                            Me.VerperfDataGridView.Rows.RemoveAt(ido)
+                            Me.VerperfBindingSource.RemoveAt(ido)
                             Try
                                 ido = ido - 1
                             Catch ex As Exception
@@ -243,7 +243,7 @@ Public Class Form1
                     If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
                         Me.Label4.Text = CInt(Me.Label2.Text)
                     Else
-                        frmMain.SphotDataGridView.Rows.RemoveAt(ido)
+                        frmMain.SphotBindingSource.RemoveAt(ido)
                         Try
                             ido = ido - 1
                         Catch ex As Exception
@@ -289,7 +289,7 @@ Public Class Form1
                     If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
                         Me.Label4.Text = CInt(Me.Label2.Text)
                     Else
-                        Me.VerperfDataGridView.Rows.RemoveAt(ido)
+                        Me.VerperfBindingSource.RemoveAt(ido)
                         Try
                             ido = ido - 1
                         Catch ex As Exception
@@ -334,7 +334,7 @@ Public Class Form1
                     If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
                         Me.Label4.Text = CInt(Me.Label2.Text)
                     Else
-                        Me.VerperfDataGridView.Rows.RemoveAt(ido)
+                        Me.VerperfBindingSource.RemoveAt(ido)
                         Try
                             ido = ido - 1
                         Catch ex As Exception

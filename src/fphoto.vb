@@ -459,7 +459,7 @@ Partial Public Class fphoto
                         ' Every matching row is removed and the deletion saved before the new
                         ' image is chosen. If the dialog is cancelled or the save fails, the
                         ' student is left with no stored photo.
-                        frmMain.SphotDataGridView.Rows.RemoveAt(k)
+                        frmMain.SphotBindingSource.RemoveAt(k)
 
                         'YOU MUST SAVE THE DELETION
                         frmMain.SphotBindingSource.EndEdit()

@@ -2170,6 +2170,7 @@ Partial Class frmMain
         '
         'SphotDataGridView
         '
+        Me.SphotDataGridView.AllowUserToAddRows = False
         Me.SphotDataGridView.AutoGenerateColumns = False
         Me.SphotDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SphotDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn14, Me.DataGridViewImageColumn1, Me.DataGridViewTextBoxColumn15})

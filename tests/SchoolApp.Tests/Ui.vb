@@ -89,6 +89,13 @@ Friend Module Ui
                    window.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open").PerformClick()
                End Sub
     End Function
+
+    ''' <summary>Selects a row of a grid and presses the Delete key on it.</summary>
+    Friend Sub PressDelete(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        grid.Rows(row).Selected = True
+        GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {Keys.Delete})
+    End Sub
 End Module
 
 ''' <summary>
