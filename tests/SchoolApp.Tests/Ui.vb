@@ -96,6 +96,13 @@ Friend Module Ui
         grid.Rows(row).Selected = True
         GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {Keys.Delete})
     End Sub
+
+    ''' <summary>Clicks the header of a grid's row, as a user picks a student.</summary>
+    Friend Sub ClickRowHeader(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Dim click As New DataGridViewCellMouseEventArgs(-1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {click})
+    End Sub
 End Module
 
 ''' <summary>
