@@ -194,6 +194,7 @@ Partial Class Form1
         '
         'VerperfDataGridView
         '
+        ' No new row: under Mono a grid with an empty new row shows none of the rows filled later.
         Me.VerperfDataGridView.AllowUserToAddRows = False
         Me.VerperfDataGridView.AutoGenerateColumns = False
         Me.VerperfDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -2170,6 +2170,7 @@ Partial Class frmMain
         '
         'SphotDataGridView
         '
+        ' No new row: under Mono a grid with an empty new row shows none of the rows filled later.
         Me.SphotDataGridView.AllowUserToAddRows = False
         Me.SphotDataGridView.AutoGenerateColumns = False
         Me.SphotDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
