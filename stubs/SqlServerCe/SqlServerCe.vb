@@ -107,12 +107,8 @@ Namespace System.Data.SqlServerCe
             Return New SqlCeTransaction(Me, _inner.BeginTransaction())
         End Function
 
-        Public Shadows Function CreateCommand() As SqlCeCommand
-            Return New SqlCeCommand("", Me)
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New SqlCeCommand("", Me)
         End Function
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -265,10 +261,6 @@ Namespace System.Data.SqlServerCe
         Public Overloads Function Add(ByVal value As SqlCeParameter) As SqlCeParameter
             _items.Add(value)
             Return value
-        End Function
-
-        Public Overloads Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As SqlCeParameter
-            Return Add(New SqlCeParameter(parameterName, value))
         End Function
 
         Public Overrides Function Add(ByVal value As Object) As Integer
