@@ -134,7 +134,6 @@ Public Class StudentTests
                    Ui.Pump()
                    deleting = Ui.Forms.Form1
                    Ui.PressDelete(deleting.Dg1, 2)
-                   Console.WriteLine("DBG grid " & main.SphotDataGridView.RowCount & " table " & main.Database1DataSet3.sphot.Rows.Count & " vis " & main.SphotDataGridView.Visible & " created " & main.SphotDataGridView.IsHandleCreated & " verperf " & deleting.VerperfDataGridView.RowCount)
                    deleting.Button1.PerformClick()
 
                    Assert.Equal({0D, 1D, 3D}, From row As DataRow In SchoolData.schoolData.DataModule.Getpupils().Tables("school").Rows Select CDec(row("ID")))
