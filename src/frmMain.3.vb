@@ -69,8 +69,9 @@ Partial Public Class frmMain
         Dim splashform As New SplashScreen1
         splashform.Show()
         ' Forces the splash to paint now, because the fills and Sleep below keep the message loop
-        ' from running.
+        ' from running. Mono's Update does not paint a window only just shown, so one DoEvents follows.
         splashform.Update()
+        Application.DoEvents()
         Me.Enabled = False
         Me.SphotTableAdapter.Fill(Me.Database1DataSet3.sphot)
         Me.VerperfTableAdapter.Fill(Me.Database3DataSet2.verperf)
@@ -88,7 +89,7 @@ Partial Public Class frmMain
         Labeterm.Text = RiverTextBox.Text
         Labyer.Text = CloveTextBox.Text
         ' Blocks the UI thread for 7 seconds with no message loop. The splash is painted by Update
-        ' beforehand, and the form stays disabled until Enabled is set back.
+        ' and DoEvents beforehand, and the form stays disabled until Enabled is set back.
         Thread.Sleep(7000)
         splashform.Close()
         Me.Enabled = True

@@ -147,7 +147,7 @@ Public Class projt
     ''' <summary>
     ''' Stores each student's total of the exam's marks and positions in class (CPos) and in stream
     ''' (SPos); equal totals share a position. The subjects are those of the exam's columns in
-    ''' Form2: the fifth exam (g) has none for maths and english.
+    ''' Form2: the fifth exam (g) has none for maths and english. The results go to verperf too.
     ''' </summary>
     Private Sub Rank(ByVal form As String)
         Dim letter As String = ExamLetter()
@@ -176,7 +176,32 @@ Public Class projt
             row("SPos") = 1 + reports.Where(Function(other) Equals(other("stream"), row("stream")) AndAlso CDec(other("TotalMarks")) > total).Count()
             SchoolData.schoolData.DataModule.SavePup(row.Table.DataSet)
         Next
+        RecordPerformance()
         reports = reports.OrderBy(Function(row) CDec(row("CPos"))).ToList()
+    End Sub
+
+    ''' <summary>
+    ''' Records each ranked student's result of the year and term in verperf, which frmMain's Past
+    ''' performance shows: one row a student, year and term. Printing again in the same term
+    ''' updates the row's figures and keeps what was typed into the others. GRADE (ik7) stays empty.
+    ''' </summary>
+    Private Sub RecordPerformance()
+        Dim year As String = frmMain.CloveTextBox.Text
+        Dim term As String = frmMain.RiverTextBox.Text
+        Dim performance As New Database3DataSet2()
+        Dim adapter As New Database3DataSet2TableAdapters.verperfTableAdapter()
+        adapter.Fill(performance.verperf)
+        For Each row As DataRow In reports
+            Dim number As String = CStr(row("ID"))
+            Dim past As Database3DataSet2.verperfRow = performance.verperf.FirstOrDefault(Function(other) Equals(other("ik1"), number) AndAlso Equals(other("ik2"), year) AndAlso Equals(other("ik3"), term))
+            If past Is Nothing Then past = performance.verperf.AddverperfRow(number, year, term, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            past("ik4") = row("FullName")
+            past("ik5") = row("stream")
+            past("ik6") = CStr(row("TotalMarks"))
+            past("ik8") = CStr(row("CPos"))
+            past("ik9") = CStr(row("SPos"))
+        Next
+        adapter.Update(performance.verperf)
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint

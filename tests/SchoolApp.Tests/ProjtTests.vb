@@ -105,6 +105,13 @@ Public Class ProjtTests
                End Sub)
     End Sub
 
+    ''' <summary>The rows of verperf past the reference row 0, ADM to PARENT joined.</summary>
+    Private Shared Function Performance() As String()
+        Dim table As New SchoolApp.Database3DataSet2.verperfDataTable()
+        Call New SchoolApp.Database3DataSet2TableAdapters.verperfTableAdapter().Fill(table)
+        Return (From row In table Where Not Equals(row("ik1"), "0") Order By row("ik1") Select String.Join("|", row.ItemArray.Take(11))).ToArray()
+    End Function
+
     <Fact>
     Public Sub AClassReportStoresTotalsAndPositionsAndPrintsAPageAStudent()
         Ui.Run(Sub()
@@ -120,24 +127,44 @@ Public Class ProjtTests
                        ds.Tables("school").Rows(0)("mtb") = 99D
                        data.SavePup(ds)
                    Next
+                   main.CloveTextBox.Text = "2026"
+                   main.RiverTextBox.Text = "TERM 1"
+                   main.PostedBindingSource.EndEdit()
+                   main.PostedTableAdapter.Update(main.Database1DataSet5.posted)
                    main.RadioButton1.Checked = True
-                   main.ReportsToolStripMenuItem.PerformClick()
-                   Dim report As SchoolApp.projt = Ui.Forms.projt
                    Dim pages As Integer = 0
-                   AddHandler report.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
-                   report.ComboBox1.SelectedItem = "F2"
-                   Using boxes As New Boxes()
-                       boxes.Handler = Sub(window)
-                                           If TypeOf window Is PrintPreviewDialog AndAlso pages = 3 Then window.Close()
-                                       End Sub
-                       report.Button1.PerformClick()
-                   End Using
+                   Dim printF2 As Action = Sub()
+                                               pages = 0
+                                               main.ReportsToolStripMenuItem.PerformClick()
+                                               Dim report As SchoolApp.projt = Ui.Forms.projt
+                                               AddHandler report.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
+                                               report.ComboBox1.SelectedItem = "F2"
+                                               Using boxes As New Boxes()
+                                                   boxes.Handler = Sub(window)
+                                                                       If TypeOf window Is PrintPreviewDialog AndAlso pages = 3 Then window.Close()
+                                                                   End Sub
+                                                   report.Button1.PerformClick()
+                                               End Using
+                                           End Sub
+                   printF2()
 
                    Assert.Equal(3, pages)
                    Assert.Equal({60D, 80D, 80D}, {Pupil(1)("TotalMarks"), Pupil(2)("TotalMarks"), Pupil(3)("TotalMarks")})
                    Assert.Equal({3D, 1D, 1D}, {Pupil(1)("CPos"), Pupil(2)("CPos"), Pupil(3)("CPos")})
                    Assert.Equal({2D, 1D, 1D}, {Pupil(1)("SPos"), Pupil(2)("SPos"), Pupil(3)("SPos")})
                    Assert.Equal(DBNull.Value, Pupil(4)("TotalMarks"))
+                   Assert.Equal({"1|2026|TERM 1|S0|F2EAST|60||3|2||", "2|2026|TERM 1|S1|F2EAST|80||1|1||", "3|2026|TERM 1|S2|F2WEST|80||1|1||"}, Performance())
+
+                   ' A comment typed into Past performance stays when the class is printed again.
+                   main.PerformanceToolStripMenuItem.PerformClick()
+                   Assert.Equal(4, main.VerperfDataGridView.RowCount)
+                   main.Database3DataSet2.verperf.First(Function(row) Equals(row("ik1"), "1"))("ik10") = "WORK HARDER"
+                   main.Button7.PerformClick()
+                   Dim ds1 As DataSet = data.GetPup(1)
+                   ds1.Tables("school").Rows(0)("mta") = 75D
+                   data.SavePup(ds1)
+                   printF2()
+                   Assert.Equal({"1|2026|TERM 1|S0|F2EAST|85||1|1|WORK HARDER|", "2|2026|TERM 1|S1|F2EAST|80||2|2||", "3|2026|TERM 1|S2|F2WEST|80||2|1||"}, Performance())
                End Sub)
     End Sub
 End Class
