@@ -81,7 +81,13 @@ Public Class Form1
 
                 ' Pupil deletions are written before the orphan passes, because those passes
                 ' compare against the reloaded Dg1.
-                SchoolData.schoolData.DataModule.Savepupils(dsPupils)
+                Try
+                    SchoolData.schoolData.DataModule.Savepupils(dsPupils)
+                Catch exs As Exception
+                    MessageBox.Show(exs.Message, "DATA ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    LoadData()
+                    Exit Sub
+                End Try
                 Call LoadData()
 
 
@@ -116,9 +122,9 @@ Public Class Form1
                         Next
                         Try
                             ' Label4 is not reset for each photo row. It holds the last matched
-                            ' id, and while it still has its designer text, CInt throws and the
-                            ' row is kept.
-                            If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
+                            ' id, and while it still has its designer text, the texts differ and
+                            ' the row is removed.
+                            If Me.Label4.Text = Me.Label2.Text Then
                                 Me.Label4.Text = CInt(Me.Label2.Text)
                             Else
                                 frmMain.SphotBindingSource.RemoveAt(ido)
@@ -140,9 +146,10 @@ Public Class Form1
                     ' UpdateAll. The Fill after it reloads the table.
                     frmMain.TableAdapterManager9.UpdateAll(frmMain.Database1DataSet3)
                     frmMain.SphotTableAdapter.Fill(frmMain.Database1DataSet3.sphot)
+                    Lavali.Text = "deleted records cleared......."
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "DATA ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End Try
-                Lavali.Text = "deleted records cleared......."
             End If
 
             ' This runs whichever branch of the If above was taken, so the performance pass and
@@ -174,7 +181,7 @@ Public Class Form1
                         End Try
                     Next
                     Try
-                        If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
+                        If Me.Label4.Text = Me.Label2.Text Then
                             Me.Label4.Text = CInt(Me.Label2.Text)
                         Else
                             Me.VerperfBindingSource.RemoveAt(ido)
@@ -193,6 +200,7 @@ Public Class Form1
                 Me.TableAdapterManager3.UpdateAll(Me.Database3DataSet2)
                 Me.VerperfTableAdapter.Fill(Me.Database3DataSet2.verperf)
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "DATA ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
 
             Me.Close()
@@ -240,7 +248,7 @@ Public Class Form1
                     End Try
                 Next
                 Try
-                    If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
+                    If Me.Label4.Text = Me.Label2.Text Then
                         Me.Label4.Text = CInt(Me.Label2.Text)
                     Else
                         frmMain.SphotBindingSource.RemoveAt(ido)
@@ -257,6 +265,8 @@ Public Class Form1
             frmMain.TableAdapterManager9.UpdateAll(frmMain.Database1DataSet3)
             frmMain.SphotTableAdapter.Fill(frmMain.Database1DataSet3.sphot)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "DATA ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
 
         ' Same keep-or-remove rule as the photo pass, applied to performance rows against the ids
@@ -286,7 +296,7 @@ Public Class Form1
                     End Try
                 Next
                 Try
-                    If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
+                    If Me.Label4.Text = Me.Label2.Text Then
                         Me.Label4.Text = CInt(Me.Label2.Text)
                     Else
                         Me.VerperfBindingSource.RemoveAt(ido)
@@ -303,6 +313,8 @@ Public Class Form1
             Me.TableAdapterManager3.UpdateAll(Me.Database3DataSet2)
             Me.VerperfTableAdapter.Fill(Me.Database3DataSet2.verperf)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "DATA ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
 
         ' Runs the performance pass again over the table as refilled by the block above.
@@ -331,7 +343,7 @@ Public Class Form1
                     End Try
                 Next
                 Try
-                    If CInt(Me.Label4.Text) = CInt(Me.Label2.Text) Then
+                    If Me.Label4.Text = Me.Label2.Text Then
                         Me.Label4.Text = CInt(Me.Label2.Text)
                     Else
                         Me.VerperfBindingSource.RemoveAt(ido)
@@ -348,6 +360,8 @@ Public Class Form1
             Me.TableAdapterManager3.UpdateAll(Me.Database3DataSet2)
             Me.VerperfTableAdapter.Fill(Me.Database3DataSet2.verperf)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "DATA ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
 
         Lavali.Text = "Database cleaned......."
