@@ -5,6 +5,9 @@ Imports System.Data.SqlServerCe
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    ' The box that CheckBox7 rescaled, so unticking puts the score back into that same box.
+    Private convertedBox7 As System.Windows.Forms.Control
+
     ''' <summary>
     ''' MaxLength caps typing in each score box at three characters, so 0 to 999. It only takes
     ''' effect once the box's text first changes, and text assigned from code is never cut by it.
@@ -323,11 +326,12 @@ Partial Public Class Form2
 
 
         Catch ex As Exception
-            ' Any failure in the commit or save lands here and shows this same message, whatever
-            ' the cause.
-            MsgBox("Data not saved,admission number in use, allocate the admission number that is in use a larger value and change it later then retry")
+            ' Any failure in the commit or save lands here and shows this message followed by the
+            ' actual error. The form stays open so the edits are kept.
+            MsgBox("Data not saved,admission number in use, allocate the admission number that is in use a larger value and change it later then retry" & vbCrLf & ex.Message)
+            Exit Sub
         End Try
-        ' The form closes and the main list reloads whether or not the save succeeded.
+        ' The form closes and the main list reloads only after the save succeeded.
         Me.Close()
         MainForm.LoadData()
 
@@ -407,9 +411,13 @@ Partial Public Class Form2
 
         If CheckBox7.Checked = True Then
             Me.Label1.Text = CheckBox7.Text
-            ' TextBox1 must hold a whole number here. This conversion sits outside the Try blocks
-            ' below.
-            frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            ' TextBox1 should hold a whole number here. If it does not, Label6 is left as it was
+            ' and the rescale below reports the problem.
+            Try
+                frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            Catch ex As InvalidCastException
+            Catch ex As OverflowException
+            End Try
 
 
             ' The term to rescale is read from the radio buttons on frmMain: 1 to 4 pick the gta
@@ -430,6 +438,7 @@ Partial Public Class Form2
                     ' 11.67, which becomes 12.
                     Dim tot As Integer = osc / ost * ott
                     gta.Text = tot
+                    convertedBox7 = gta
                     ' A positive score that rounds down to 0 is raised to 1, so a mark never
                     ' disappears through scaling. For example, 1 out of 300 on a 100 scale is
                     ' 0.33, which would give 0 and becomes 1.
@@ -439,7 +448,8 @@ Partial Public Class Form2
 
 
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox7)
+                    Exit Sub
                 End Try
 
             End If
@@ -456,13 +466,15 @@ Partial Public Class Form2
                     ' positive score never falls to 0.
                     Dim tot As Integer = osc / ost * ott
                     Me.gtb.Text = tot
+                    convertedBox7 = gtb
                     If gtb.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then gtb.Text = "1"
                     End If
 
 
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox7)
+                    Exit Sub
                 End Try
 
             End If
@@ -479,12 +491,14 @@ Partial Public Class Form2
                     ' positive score never falls to 0.
                     Dim tot As Integer = osc / ost * ott
                     Me.gtc.Text = tot
+                    convertedBox7 = gtc
                     If gtc.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then gtc.Text = "1"
                     End If
 
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox7)
+                    Exit Sub
                 End Try
 
             End If
@@ -501,12 +515,14 @@ Partial Public Class Form2
                     ' positive score never falls to 0.
                     Dim tot As Integer = osc / ost * ott
                     Me.gtd.Text = tot
+                    convertedBox7 = gtd
                     If gtd.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then gtd.Text = "1"
                     End If
 
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox7)
+                    Exit Sub
                 End Try
 
             End If
@@ -523,12 +539,14 @@ Partial Public Class Form2
                     ' scores.
                     Dim tot As Integer = osc / ost * ott
                     Me.Tex7.Text = tot
+                    convertedBox7 = Tex7
                     If Tex7.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then Tex7.Text = "1"
                     End If
 
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox7)
+                    Exit Sub
                 End Try
 
             End If
@@ -537,19 +555,27 @@ Partial Public Class Form2
         End If
 
 
-        ' Unticking puts back the value saved in Ljg for the box picked on frmMain. CInt(Ljg.Text)
-        ' is not guarded, so Ljg must already hold a number, which a ticked pass with a numeric
-        ' score leaves there.
+        ' Unticking puts back the value saved in Ljg into the box that ticking rescaled. When no
+        ' box was rescaled, none is changed.
         If CheckBox7.Checked = False Then
-            If frmMain.RadioButton1.Checked = True Then gta.Text = CInt(Ljg.Text)
-            If frmMain.RadioButton2.Checked = True Then gtb.Text = CInt(Ljg.Text)
-            If frmMain.RadioButton3.Checked = True Then gtc.Text = CInt(Ljg.Text)
-            If frmMain.RadioButton4.Checked = True Then gtd.Text = CInt(Ljg.Text)
+            If convertedBox7 Is gta Then gta.Text = CInt(Ljg.Text)
+            If convertedBox7 Is gtb Then gtb.Text = CInt(Ljg.Text)
+            If convertedBox7 Is gtc Then gtc.Text = CInt(Ljg.Text)
+            If convertedBox7 Is gtd Then gtd.Text = CInt(Ljg.Text)
 
-            If frmMain.RadioButton12.Checked = True Then Tex7.Text = CInt(Ljg.Text)
+            If convertedBox7 Is Tex7 Then Tex7.Text = CInt(Ljg.Text)
 
+            convertedBox7 = Nothing
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Tells why a score could not be rescaled and unticks its box, which leaves the score as it was.
+    ''' </summary>
+    Private Sub RescaleFailed(ByVal ex As Exception, ByVal box As CheckBox)
+        MsgBox("Score not rescaled: " & ex.Message)
+        box.Checked = False
     End Sub
 End Class
