@@ -1,6 +1,12 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    ' The box that each of CheckBox8 to CheckBox10 converted, so unticking puts the days back
+    ' into that same box.
+    Private convertedBox8 As System.Windows.Forms.Control
+    Private convertedBox9 As System.Windows.Forms.Control
+    Private convertedBox10 As System.Windows.Forms.Control
+
     ''' <summary>
     ''' Converts one of the boxes hta, htb, htc, htd or Tex8 from days to a mark when ticked, and
     ''' puts the days back when unticked. Lh keeps the day count from before the conversion. It is
@@ -11,9 +17,15 @@ Partial Public Class Form2
             Label1.Text = CheckBox8.Text
 
             Dim total As Integer
-            ' TextBox1 must hold a number when the box is ticked, because this conversion sits
-            ' outside every Try below.
-            frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            ' If TextBox1 does not hold a number, the box is unticked again before any term is
+            ' changed.
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show("Total school days must be a number.")
+                CheckBox8.Checked = False
+                Exit Sub
+            End Try
             ' The radio buttons on frmMain pick the term, and only the branch for the checked one
             ' changes its box.
             If frmMain.RadioButton1.Checked Then
@@ -28,10 +40,11 @@ Partial Public Class Form2
                     ' whole number, with halves going to the even one. With max 10: 45 of 90 days
                     ' gives 5.0, stored as 5; 27 of 180 gives 1.5, stored as 2; 9 of 180 gives
                     ' 0.5, stored as 0. If the total is 0 days, the result is Infinity or NaN,
-                    ' which overflows the Integer. The Catch then leaves the box holding its day
-                    ' count.
+                    ' which overflows the Integer. The Catch then tells the user and unticks the box,
+                    ' which still holds its day count.
                     total = hta_ / total_ * maxnumber
                     hta.Text = total
+                    convertedBox8 = hta
                     ' A result rounded down to 0 becomes 1 when the saved day count is above 0, so
                     ' attending at all always shows at least 1. With 0 days attended the mark
                     ' stays 0.
@@ -41,7 +54,8 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox8.Checked = False
                 End Try
             End If
             If frmMain.RadioButton2.Checked Then
@@ -52,13 +66,15 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     htb.Text = total
+                    convertedBox8 = htb
                     If htb.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
                             htb.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox8.Checked = False
                 End Try
             End If
             If frmMain.RadioButton3.Checked Then
@@ -69,13 +85,15 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     htc.Text = total
+                    convertedBox8 = htc
                     If htc.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
                             htc.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox8.Checked = False
                 End Try
             End If
             If frmMain.RadioButton4.Checked Then
@@ -86,6 +104,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     htd.Text = total
+                    convertedBox8 = htd
                     If htd.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
                             htd.Text = "1"
@@ -93,7 +112,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox8.Checked = False
                 End Try
             End If
             If frmMain.RadioButton12.Checked Then
@@ -104,6 +124,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     Tex8.Text = total
+                    convertedBox8 = Tex8
                     If Tex8.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
                             Tex8.Text = "1"
@@ -111,29 +132,31 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox8.Checked = False
                 End Try
             End If
 
         End If
-        ' This writes the saved count into the box of the term selected now, not the term selected
-        ' at ticking. If the term changes in between, the count lands in the other term's box.
+        ' This writes the saved count back into the box converted at ticking, whichever term is
+        ' selected now. If nothing was converted, no box is changed.
         If CheckBox8.Checked = False Then
-            If frmMain.RadioButton1.Checked Then
+            If convertedBox8 Is hta Then
                 hta.Text = CInt(Lh.Text)
             End If
-            If frmMain.RadioButton2.Checked Then
+            If convertedBox8 Is htb Then
                 htb.Text = CInt(Lh.Text)
             End If
-            If frmMain.RadioButton3.Checked Then
+            If convertedBox8 Is htc Then
                 htc.Text = CInt(Lh.Text)
             End If
-            If frmMain.RadioButton4.Checked Then
+            If convertedBox8 Is htd Then
                 htd.Text = CInt(Lh.Text)
             End If
-            If frmMain.RadioButton12.Checked Then
+            If convertedBox8 Is Tex8 Then
                 Tex8.Text = CInt(Lh.Text)
             End If
+            convertedBox8 = Nothing
         End If
     End Sub
     ''' <summary>
@@ -145,7 +168,13 @@ Partial Public Class Form2
             Label1.Text = CheckBox9.Text
 
             Dim total As Integer
-            frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show("Total school days must be a number.")
+                CheckBox9.Checked = False
+                Exit Sub
+            End Try
             If frmMain.RadioButton1.Checked Then
                 Try
                     ' Must run before the box is overwritten, since unticking restores from Lr.
@@ -157,13 +186,15 @@ Partial Public Class Form2
                     ' 0, then raised to 1 below.
                     total = hta_ / total_ * maxnumber
                     rta.Text = total
+                    convertedBox9 = rta
                     If rta.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
                             rta.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox9.Checked = False
                 End Try
             End If
             If frmMain.RadioButton2.Checked Then
@@ -174,6 +205,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     rtb.Text = total
+                    convertedBox9 = rtb
                     If rtb.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
                             rtb.Text = "1"
@@ -181,7 +213,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox9.Checked = False
                 End Try
             End If
             If frmMain.RadioButton3.Checked Then
@@ -192,6 +225,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     rtc.Text = total
+                    convertedBox9 = rtc
                     If rtc.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
                             rtc.Text = "1"
@@ -199,7 +233,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox9.Checked = False
                 End Try
             End If
             If frmMain.RadioButton4.Checked Then
@@ -210,6 +245,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     rtd.Text = total
+                    convertedBox9 = rtd
                     If rtd.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
                             rtd.Text = "1"
@@ -217,7 +253,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox9.Checked = False
                 End Try
             End If
             If frmMain.RadioButton12.Checked Then
@@ -228,6 +265,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     Tex9.Text = total
+                    convertedBox9 = Tex9
                     If Tex9.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
                             Tex9.Text = "1"
@@ -235,28 +273,30 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox9.Checked = False
                 End Try
             End If
 
         End If
-        ' Restores Lr into the box of whichever term is selected at the time of unticking.
+        ' Restores Lr into the box converted at ticking, as for CheckBox8.
         If CheckBox9.Checked = False Then
-            If frmMain.RadioButton1.Checked Then
+            If convertedBox9 Is rta Then
                 rta.Text = CInt(Lr.Text)
             End If
-            If frmMain.RadioButton2.Checked Then
+            If convertedBox9 Is rtb Then
                 rtb.Text = CInt(Lr.Text)
             End If
-            If frmMain.RadioButton3.Checked Then
+            If convertedBox9 Is rtc Then
                 rtc.Text = CInt(Lr.Text)
             End If
-            If frmMain.RadioButton4.Checked Then
+            If convertedBox9 Is rtd Then
                 rtd.Text = CInt(Lr.Text)
             End If
-            If frmMain.RadioButton12.Checked Then
+            If convertedBox9 Is Tex9 Then
                 Tex9.Text = CInt(Lr.Text)
             End If
+            convertedBox9 = Nothing
         End If
     End Sub
     ''' <summary>
@@ -268,7 +308,13 @@ Partial Public Class Form2
             Label1.Text = CheckBox10.Text
 
             Dim total As Integer
-            frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
+            Catch ex As Exception
+                System.Windows.Forms.MessageBox.Show("Total school days must be a number.")
+                CheckBox10.Checked = False
+                Exit Sub
+            End Try
             If frmMain.RadioButton1.Checked Then
                 Try
                     ' Must run before the box is overwritten, since unticking restores from Ls.
@@ -280,6 +326,7 @@ Partial Public Class Form2
                     ' the box keeps its days.
                     total = hta_ / total_ * maxnumber
                     sta.Text = total
+                    convertedBox10 = sta
                     If sta.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
                             sta.Text = "1"
@@ -287,7 +334,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox10.Checked = False
                 End Try
             End If
 
@@ -299,6 +347,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     stb.Text = total
+                    convertedBox10 = stb
                     If stb.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
                             stb.Text = "1"
@@ -306,7 +355,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox10.Checked = False
                 End Try
 
             End If
@@ -318,6 +368,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     stc.Text = total
+                    convertedBox10 = stc
                     If stc.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
                             stc.Text = "1"
@@ -325,7 +376,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox10.Checked = False
                 End Try
             End If
             If frmMain.RadioButton4.Checked Then
@@ -336,6 +388,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     std.Text = total
+                    convertedBox10 = std
                     If std.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
                             std.Text = "1"
@@ -343,7 +396,8 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox10.Checked = False
                 End Try
             End If
             If frmMain.RadioButton12.Checked Then
@@ -354,6 +408,7 @@ Partial Public Class Form2
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     total = hta_ / total_ * maxnumber
                     Tex10.Text = total
+                    convertedBox10 = Tex10
                     If Tex10.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
                             Tex10.Text = "1"
@@ -361,28 +416,30 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-
+                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
+                    CheckBox10.Checked = False
                 End Try
             End If
 
         End If
-        ' Restores Ls into the box of whichever term is selected at the time of unticking.
+        ' Restores Ls into the box converted at ticking, as for CheckBox8.
         If CheckBox10.Checked = False Then
-            If frmMain.RadioButton1.Checked Then
+            If convertedBox10 Is sta Then
                 sta.Text = CInt(Ls.Text)
             End If
-            If frmMain.RadioButton2.Checked Then
+            If convertedBox10 Is stb Then
                 stb.Text = CInt(Ls.Text)
             End If
-            If frmMain.RadioButton3.Checked Then
+            If convertedBox10 Is stc Then
                 stc.Text = CInt(Ls.Text)
             End If
-            If frmMain.RadioButton4.Checked Then
+            If convertedBox10 Is std Then
                 std.Text = CInt(Ls.Text)
             End If
-            If frmMain.RadioButton12.Checked Then
+            If convertedBox10 Is Tex10 Then
                 Tex10.Text = CInt(Ls.Text)
             End If
+            convertedBox10 = Nothing
         End If
     End Sub
 
