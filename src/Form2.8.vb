@@ -1,12 +1,21 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    ' The box that each of CheckBox5 and CheckBox6 rescaled, so unticking puts the mark back
+    ' into that same box.
+    Private convertedBox5 As System.Windows.Forms.Control
+    Private convertedBox6 As System.Windows.Forms.Control
+
     Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         If CheckBox5.Checked = True Then
             Label1.Text = CheckBox5.Text
-            ' This line is outside the Try, so TextBox1 must hold an integer here. The Validating
-            ' handler replaces an empty or "0" entry with Label2's value.
-            frmMain.Label6.Text = CInt(TextBox1.Text)
+            ' A TextBox1 entry that is not an integer leaves Label6 as it was, and the rescale
+            ' below reports it. The Validating handler replaces an empty or "0" entry with
+            ' Label2's value.
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text)
+            Catch ex As Exception
+            End Try
             If frmMain.RadioButton1.Checked = True Then
                 Try
                     ' Lb keeps the raw mark so that unchecking can put it back. It holds one value
@@ -20,12 +29,14 @@ Partial Public Class Form2
                     ' as 62, while 7 out of 8 gives 87.5, stored as 88.
                     Dim j As Integer = (mt / nt) * maxttl
                     bta.Text = j
+                    convertedBox5 = bta
                     ' A positive raw mark never shows as 0 after rescaling. Raw 1 out of 300
                     ' scaled to 100 gives 0.33, which rounds to 0 and is then raised to 1.
                     If bta.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then bta.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox5)
                 End Try
             End If
 
@@ -37,10 +48,12 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     btb.Text = j
+                    convertedBox5 = btb
                     If btb.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then btb.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox5)
                 End Try
             End If
 
@@ -52,10 +65,12 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     btc.Text = j
+                    convertedBox5 = btc
                     If btc.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then btc.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox5)
                 End Try
             End If
 
@@ -67,10 +82,12 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     btd.Text = j
+                    convertedBox5 = btd
                     If btd.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then btd.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox5)
                 End Try
             End If
             If frmMain.RadioButton12.Checked = True Then
@@ -81,21 +98,24 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     Tex5.Text = j
+                    convertedBox5 = Tex5
                     If Tex5.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then Tex5.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox5)
                 End Try
             End If
         End If
-        ' Restores into the box of the exam now chosen in frmMain, so that exam must match the one
-        ' chosen when the box was checked. CInt throws if Lb is empty or not numeric.
+        ' Restores Lb into the box rescaled when the box was checked, whichever exam is chosen in
+        ' frmMain now.
         If CheckBox5.Checked = False Then
-            If frmMain.RadioButton1.Checked = True Then bta.Text = CInt(Lb.Text)
-            If frmMain.RadioButton2.Checked = True Then btb.Text = CInt(Lb.Text)
-            If frmMain.RadioButton3.Checked = True Then btc.Text = CInt(Lb.Text)
-            If frmMain.RadioButton4.Checked = True Then btd.Text = CInt(Lb.Text)
-            If frmMain.RadioButton12.Checked = True Then Tex5.Text = CInt(Lb.Text)
+            If convertedBox5 Is bta Then bta.Text = CInt(Lb.Text)
+            If convertedBox5 Is btb Then btb.Text = CInt(Lb.Text)
+            If convertedBox5 Is btc Then btc.Text = CInt(Lb.Text)
+            If convertedBox5 Is btd Then btd.Text = CInt(Lb.Text)
+            If convertedBox5 Is Tex5 Then Tex5.Text = CInt(Lb.Text)
+            convertedBox5 = Nothing
         End If
     End Sub
 
@@ -105,11 +125,14 @@ Partial Public Class Form2
     Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
         If CheckBox6.Checked = True Then
             Label1.Text = CheckBox6.Text
-            frmMain.Label6.Text = CInt(TextBox1.Text)
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text)
+            Catch ex As Exception
+            End Try
             If frmMain.RadioButton1.Checked = True Then
                 Try
-                    ' If any conversion below throws, the mark box keeps its text, but Lp has
-                    ' already been overwritten. The conversion throws when TextBox1 is 0, since
+                    ' If any conversion below throws, the Catch reports it and unticks the box, and
+                    ' the mark box keeps its text. The conversion throws when TextBox1 is 0, since
                     ' the quotient is then infinite or NaN.
                     Lp.Text = pta.Text
                     Dim mt As Integer = pta.Text
@@ -117,10 +140,12 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     pta.Text = j
+                    convertedBox6 = pta
                     If pta.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then pta.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox6)
                 End Try
             End If
 
@@ -132,10 +157,12 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     ptb.Text = j
+                    convertedBox6 = ptb
                     If ptb.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then ptb.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox6)
                 End Try
             End If
 
@@ -147,10 +174,12 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     ptc.Text = j
+                    convertedBox6 = ptc
                     If ptc.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then ptc.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox6)
                 End Try
             End If
 
@@ -162,10 +191,12 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     ptd.Text = j
+                    convertedBox6 = ptd
                     If ptd.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then ptd.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox6)
                 End Try
             End If
             If frmMain.RadioButton12.Checked = True Then
@@ -176,21 +207,23 @@ Partial Public Class Form2
                     Dim maxttl As Integer = Label2.Text
                     Dim j As Integer = (mt / nt) * maxttl
                     Tex6.Text = j
+                    convertedBox6 = Tex6
                     If Tex6.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then Tex6.Text = "1"
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox6)
                 End Try
             End If
         End If
-        ' This restore uses the exam chosen in frmMain at uncheck time, as in CheckBox5. CInt
-        ' throws if Lp is empty or not numeric.
+        ' This restore uses the box rescaled when the box was checked, as in CheckBox5.
         If CheckBox6.Checked = False Then
-            If frmMain.RadioButton1.Checked = True Then pta.Text = CInt(Lp.Text)
-            If frmMain.RadioButton2.Checked = True Then ptb.Text = CInt(Lp.Text)
-            If frmMain.RadioButton3.Checked = True Then ptc.Text = CInt(Lp.Text)
-            If frmMain.RadioButton4.Checked = True Then ptd.Text = CInt(Lp.Text)
-            If frmMain.RadioButton12.Checked = True Then Tex6.Text = CInt(Lp.Text)
+            If convertedBox6 Is pta Then pta.Text = CInt(Lp.Text)
+            If convertedBox6 Is ptb Then ptb.Text = CInt(Lp.Text)
+            If convertedBox6 Is ptc Then ptc.Text = CInt(Lp.Text)
+            If convertedBox6 Is ptd Then ptd.Text = CInt(Lp.Text)
+            If convertedBox6 Is Tex6 Then Tex6.Text = CInt(Lp.Text)
+            convertedBox6 = Nothing
         End If
     End Sub
 
