@@ -229,7 +229,7 @@ Partial Class Form3
         '
         'Form3
         '
-        Me.AcceptButton = Me.Button2
+        Me.AcceptButton = Me.Button3
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True

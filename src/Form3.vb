@@ -31,8 +31,7 @@ Public Class Form3
         ' applied until OK is enabled.
         TextBox7.SelectAll()
         TextBox7.Focus()
-        ' The designer sets Cancel as the accept button. Switching it here makes Enter submit the
-        ' password while the lock group is showing.
+        ' Enter submits the password while the lock group is showing.
         AcceptButton = Button3
     End Sub
 
@@ -418,9 +417,8 @@ Public Class Form3
             ' GroupBox1 sits over the middle name boxes (about 29,69 to 262,185). Hiding it is
             ' what makes the third to fifth boxes reachable after unlocking.
             GroupBox1.Visible = False
-            ' Once unlocked, Enter means Cancel, so pressing Enter after editing closes without
-            ' applying the names. Only a click on OK runs the checks.
-            AcceptButton = Button2
+            ' Once unlocked, Enter means OK, so pressing Enter after editing runs the checks.
+            AcceptButton = Button1
         End If
     End Sub
 End Class
