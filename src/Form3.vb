@@ -38,12 +38,6 @@ Public Class Form3
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Try
-            frmMain.Lsta.Text = TextBox1.Text
-            frmMain.Lstb.Text = TextBox2.Text
-            frmMain.Lstc.Text = TextBox3.Text
-            frmMain.Lstd.Text = TextBox4.Text
-            frmMain.Lste.Text = TextBox5.Text
-            frmMain.Lstf.Text = TextBox6.Text
 
             ' Checks run in order and the first match wins. Every failure shows the same message
             ' and restores all six boxes from the main screen's St fields, so one bad name
@@ -383,6 +377,12 @@ Public Class Form3
                 TextBox6.Text = frmMain.St6TextBox.Text
 
             Else
+                frmMain.Lsta.Text = TextBox1.Text
+                frmMain.Lstb.Text = TextBox2.Text
+                frmMain.Lstc.Text = TextBox3.Text
+                frmMain.Lstd.Text = TextBox4.Text
+                frmMain.Lste.Text = TextBox5.Text
+                frmMain.Lstf.Text = TextBox6.Text
                 ' Only marks a stream rename as pending on the main screen. The new names are not
                 ' applied to any class here; the message tells the user to finish that in the
                 ' follow-up procedure.
