@@ -341,8 +341,8 @@ Partial Public Class frmMain
 
     Private Sub Btivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btivate.Click
         ' Three outcomes. The master code opens the box that edits both codes (Button4, with BSave
-        ' hidden). The manage code opens the password box. Anything else aborts and restores the
-        ' menus.
+        ' hidden). The manage code opens the password box. Anything else typed in Treset aborts
+        ' and restores the menus.
         If Treset.Text = "MASTER_CODE_PLACEHOLDER" Then
             'give change memory code form.
 
@@ -369,7 +369,7 @@ Partial Public Class frmMain
             Tlogpass.Text = PasswordTextBox.Text
             Todelet.Text = PdeleteTextBox.Text
             Button6.Visible = True
-        Else
+        ElseIf Treset.Visible Then
             'abort
             Treset.Text = ""
             Treset.Visible = False
@@ -382,8 +382,8 @@ Partial Public Class frmMain
             Label1.Visible = False
 
         End If
-        ' This check runs on every click, whatever the Treset branch above did. When Tmanage does
-        ' not match, its else branch clears Tmanage and re-enables the four menu items.
+        ' When Tmanage is shown and does not match, the second branch clears Tmanage and re-enables
+        ' the four menu items.
         If Tmanage.Text = ManagepTextBox.Text Then
             ' give change reset code form
             GroupBox4.Visible = True
@@ -396,7 +396,7 @@ Partial Public Class frmMain
             Btivate.Visible = False
             Button4.Visible = False
             TCNtman.Text = ManagepTextBox.Text
-        Else
+        ElseIf Tmanage.Visible Then
             'abort
             Tmanage.Text = ""
 
