@@ -1,6 +1,12 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    ' The box that each of CheckBox11, CheckBox12 and CheckBox1 rescaled, so unticking puts the
+    ' mark back into that same box.
+    Private convertedBox11 As System.Windows.Forms.Control
+    Private convertedBox12 As System.Windows.Forms.Control
+    Private convertedBox1 As System.Windows.Forms.Control
+
     ''' <summary>
     ''' Ticking rescales the selected term's field from the maximum in TextBox1 to the one in
     ''' Label2, and unticking writes back the saved original. The term checks are separate Ifs, and
@@ -10,13 +16,16 @@ Partial Public Class Form2
 
         If CheckBox11.Checked = True Then
             Label1.Text = CheckBox11.Text
-            ' This runs before any Try, so an empty or non-numeric TextBox1 throws here and no
-            ' field is rescaled.
-            frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            ' An empty or non-numeric TextBox1 leaves Label6 as it was, and the rescale below
+            ' reports it.
+            Try
+                frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            Catch ex As Exception
+            End Try
             If frmMain.RadioButton1.Checked = True Then
                 Try
                     ' The original is saved before any parsing. If a later conversion throws, the
-                    ' empty Catch leaves the field unchanged while Lar already holds its text.
+                    ' Catch reports it and unticks the box, and the field keeps its text.
                     Me.Lar.Text = ata.Text
                     Dim obtained As Integer = Me.ata.Text
                     Dim outOf As Integer = Me.TextBox1.Text
@@ -28,6 +37,7 @@ Partial Public Class Form2
                     ' the field keeps its value.
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.ata.Text = scaled
+                    convertedBox11 = ata
                     ' Text is compared with "0" right after an Integer was written to it, so it
                     ' reads exactly "0" here. For example, 1 of 40 rescaled to 10 is 0.25 and is
                     ' stored as 0, then raised to 1 because the saved original is above zero. A
@@ -38,7 +48,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox11)
                 End Try
 
             End If
@@ -50,13 +60,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.atb.Text = scaled
+                    convertedBox11 = atb
                     If Me.atb.Text = "0" Then
                         If CInt(Me.Lar.Text) > 0 Then
                             Me.atb.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox11)
                 End Try
 
             End If
@@ -68,13 +79,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.atc.Text = scaled
+                    convertedBox11 = atc
                     If Me.atc.Text = "0" Then
                         If CInt(Me.Lar.Text) > 0 Then
                             Me.atc.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox11)
                 End Try
 
 
@@ -87,13 +99,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.atd.Text = scaled
+                    convertedBox11 = atd
                     If Me.atd.Text = "0" Then
                         If CInt(Me.Lar.Text) > 0 Then
                             Me.atd.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox11)
                 End Try
 
             End If
@@ -106,13 +119,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.Tex11.Text = scaled
+                    convertedBox11 = Tex11
                     If Me.Tex11.Text = "0" Then
                         If CInt(Me.Lar.Text) > 0 Then
                             Me.Tex11.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox11)
                 End Try
 
 
@@ -121,31 +135,30 @@ Partial Public Class Form2
 
         If CheckBox11.Checked = False Then
 
-            If frmMain.RadioButton1.Checked = True Then
-                ' This writes into the field of the term selected now, not the one selected when
-                ' the box was ticked. If the term changed in between, the saved value lands in the
-                ' other term's field. CInt here is outside any Try, so a non-numeric saved text
-                ' throws out of the handler.
+            If convertedBox11 Is ata Then
+                ' This writes into the field rescaled at ticking, whichever term is selected now.
+                ' Lar holds a number there, since its conversion succeeded.
                 Me.ata.Text = CInt(Me.Lar.Text)
 
             End If
-            If frmMain.RadioButton2.Checked = True Then
+            If convertedBox11 Is atb Then
                 Me.atb.Text = CInt(Me.Lar.Text)
 
             End If
-            If frmMain.RadioButton3.Checked = True Then
+            If convertedBox11 Is atc Then
                 Me.atc.Text = CInt(Me.Lar.Text)
 
             End If
-            If frmMain.RadioButton4.Checked = True Then
+            If convertedBox11 Is atd Then
                 Me.atd.Text = CInt(Me.Lar.Text)
 
             End If
-            If frmMain.RadioButton12.Checked = True Then
+            If convertedBox11 Is Tex11 Then
                 Me.Tex11.Text = CInt(Me.Lar.Text)
 
             End If
 
+            convertedBox11 = Nothing
         End If
 
 
@@ -159,7 +172,10 @@ Partial Public Class Form2
 
         If CheckBox12.Checked = True Then
             Label1.Text = CheckBox12.Text
-            frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            Try
+                frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            Catch ex As Exception
+            End Try
             If frmMain.RadioButton1.Checked = True Then
                 Try
                     Me.Laco.Text = q1.Text
@@ -168,13 +184,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.q1.Text = scaled
+                    convertedBox12 = q1
                     If Me.q1.Text = "0" Then
                         If CInt(Me.Laco.Text) > 0 Then
                             Me.q1.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox12)
                 End Try
 
             End If
@@ -186,13 +203,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.q2.Text = scaled
+                    convertedBox12 = q2
                     If Me.q2.Text = "0" Then
                         If CInt(Me.Laco.Text) > 0 Then
                             Me.q2.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox12)
                 End Try
 
 
@@ -205,13 +223,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.q3.Text = scaled
+                    convertedBox12 = q3
                     If Me.q3.Text = "0" Then
                         If CInt(Me.Laco.Text) > 0 Then
                             Me.q3.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox12)
                 End Try
 
             End If
@@ -223,13 +242,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.q4.Text = scaled
+                    convertedBox12 = q4
                     If Me.q4.Text = "0" Then
                         If CInt(Me.Laco.Text) > 0 Then
                             Me.q4.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox12)
                 End Try
 
             End If
@@ -241,13 +261,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.Tex12.Text = scaled
+                    convertedBox12 = Tex12
                     If Me.Tex12.Text = "0" Then
                         If CInt(Me.Laco.Text) > 0 Then
                             Me.Tex12.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox12)
                 End Try
 
 
@@ -256,27 +277,28 @@ Partial Public Class Form2
 
         If CheckBox12.Checked = False Then
 
-            If frmMain.RadioButton1.Checked = True Then
+            If convertedBox12 Is q1 Then
                 Me.q1.Text = CInt(Me.Laco.Text)
 
             End If
-            If frmMain.RadioButton2.Checked = True Then
+            If convertedBox12 Is q2 Then
                 Me.q2.Text = CInt(Me.Laco.Text)
 
             End If
-            If frmMain.RadioButton3.Checked = True Then
+            If convertedBox12 Is q3 Then
                 Me.q3.Text = CInt(Me.Laco.Text)
 
             End If
-            If frmMain.RadioButton4.Checked = True Then
+            If convertedBox12 Is q4 Then
                 Me.q4.Text = CInt(Me.Laco.Text)
 
             End If
-            If frmMain.RadioButton12.Checked = True Then
+            If convertedBox12 Is Tex12 Then
                 Me.Tex12.Text = CInt(Me.Laco.Text)
 
             End If
 
+            convertedBox12 = Nothing
         End If
 
     End Sub
@@ -288,7 +310,10 @@ Partial Public Class Form2
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             Label1.Text = CheckBox1.Text
-            frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            Try
+                frmMain.Label6.Text = CInt(Me.TextBox1.Text)
+            Catch ex As Exception
+            End Try
             If frmMain.RadioButton1.Checked = True Then
                 Try
                     Me.Lm.Text = Me.mta.Text
@@ -297,13 +322,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.mta.Text = scaled
+                    convertedBox1 = mta
                     If Me.mta.Text = "0" Then
                         If CInt(Me.Lm.Text) > 0 Then
                             Me.mta.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox1)
                 End Try
 
             End If
@@ -315,13 +341,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.mtb.Text = scaled
+                    convertedBox1 = mtb
                     If Me.mtb.Text = "0" Then
                         If CInt(Me.Lm.Text) > 0 Then
                             Me.mtb.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox1)
                 End Try
 
             End If
@@ -333,13 +360,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.mtc.Text = scaled
+                    convertedBox1 = mtc
                     If Me.mtc.Text = "0" Then
                         If CInt(Me.Lm.Text) > 0 Then
                             Me.mtc.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox1)
                 End Try
 
             End If
@@ -351,13 +379,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.mtd.Text = scaled
+                    convertedBox1 = mtd
                     If Me.mtd.Text = "0" Then
                         If CInt(Me.Lm.Text) > 0 Then
                             Me.mtd.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox1)
                 End Try
 
             End If
@@ -369,13 +398,14 @@ Partial Public Class Form2
                     Dim chs As Integer = Me.Label2.Text
                     Dim scaled As Integer = obtained / outOf * chs
                     Me.Tex1.Text = scaled
+                    convertedBox1 = Tex1
                     If Me.Tex1.Text = "0" Then
                         If CInt(Me.Lm.Text) > 0 Then
                             Me.Tex1.Text = "1"
                         End If
                     End If
                 Catch ex As Exception
-
+                    RescaleFailed(ex, CheckBox1)
                 End Try
 
 
@@ -384,27 +414,28 @@ Partial Public Class Form2
 
         If CheckBox1.Checked = False Then
 
-            If frmMain.RadioButton1.Checked = True Then
+            If convertedBox1 Is mta Then
                 Me.mta.Text = CInt(Me.Lm.Text)
 
             End If
-            If frmMain.RadioButton2.Checked = True Then
+            If convertedBox1 Is mtb Then
                 Me.mtb.Text = CInt(Me.Lm.Text)
 
             End If
-            If frmMain.RadioButton3.Checked = True Then
+            If convertedBox1 Is mtc Then
                 Me.mtc.Text = CInt(Me.Lm.Text)
 
             End If
-            If frmMain.RadioButton4.Checked = True Then
+            If convertedBox1 Is mtd Then
                 Me.mtd.Text = CInt(Me.Lm.Text)
 
             End If
-            If frmMain.RadioButton12.Checked = True Then
+            If convertedBox1 Is Tex1 Then
                 Me.Tex1.Text = CInt(Me.Lm.Text)
 
             End If
 
+            convertedBox1 = Nothing
         End If
 
     End Sub

@@ -1,6 +1,12 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    ' The box that each of CheckBox2 to CheckBox4 rescaled, so unticking puts the mark back
+    ' into that same box.
+    Private convertedBox2 As System.Windows.Forms.Control
+    Private convertedBox3 As System.Windows.Forms.Control
+    Private convertedBox4 As System.Windows.Forms.Control
+
     ''' <summary>
     ''' Ticking CheckBox2 rescales the selected term's mark in eta..etd or Tex2 from TextBox1's
     ''' out-of total to Label2's target total. Unticking writes back the mark saved in Le. Each
@@ -11,21 +17,22 @@ Partial Public Class Form2
         If CheckBox2.Checked = True Then
 
             Label1.Text = CheckBox2.Text
-            ' TextBox1 is converted outside any Try, so a blank or non-numeric out-of total raises
-            ' here before any mark changes. CInt also rounds a decimal total, e.g. "12.5" shows as
-            ' 12.
-            frmMain.Label6.Text = CInt(TextBox1.Text)
+            ' A blank or non-numeric out-of total leaves Label6 as it was, and the rescale below
+            ' reports it. CInt also rounds a decimal total, e.g. "12.5" shows as 12.
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text)
+            Catch ex As Exception
+            End Try
 
             If frmMain.RadioButton1.Checked = True Then
                 Try
                     ' The original text is saved before any conversion so that unticking can
-                    ' restore it. Le holds one value for the subject, not one per term, so
-                    ' changing the selected term between tick and untick restores into the newly
-                    ' selected term's box.
+                    ' restore it. Le holds one value for the subject, not one per term, and
+                    ' unticking restores it into the box rescaled here.
                     Le.Text = eta.Text
                     ' Each text converts to Integer with rounding, so a fractional mark or total
                     ' is rounded before scaling. A blank or non-numeric value throws, and the
-                    ' empty Catch leaves the mark as it was.
+                    ' Catch reports it and unticks the box, leaving the mark as it was.
                     Dim Hr As Integer = eta.Text
                     Dim Tow As Integer = TextBox1.Text
                     Dim Tag As Integer = Label2.Text
@@ -34,9 +41,10 @@ Partial Public Class Form2
                     ' result rounds to the nearest integer, with halves going to the even number.
                     ' For example, mark 7 out of 20 scaled to 50 is 17.5, which becomes 18; mark 5
                     ' out of 20 scaled to 10 is 2.5, which becomes 2. An out-of total of 0 yields
-                    ' Infinity or NaN, whose conversion throws and is swallowed below.
+                    ' Infinity or NaN, whose conversion throws and is reported below.
                     Dim Res As Integer = Hr / Tow * Tag
                     eta.Text = Res
+                    convertedBox2 = eta
 
                     ' This keeps a nonzero mark from vanishing through rounding: 1 out of 100
                     ' scaled to 20 is 0.2, which rounds to 0 and is shown as 1. A zero or negative
@@ -47,6 +55,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox2)
                 End Try
             End If
 
@@ -60,6 +69,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     etb.Text = Res
+                    convertedBox2 = etb
 
                     If etb.Text = "0" Then
                         If CInt(Le.Text) > 0 Then
@@ -67,6 +77,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox2)
                 End Try
             End If
 
@@ -79,6 +90,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     etc.Text = Res
+                    convertedBox2 = etc
 
                     If etc.Text = "0" Then
                         If CInt(Le.Text) > 0 Then
@@ -86,6 +98,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox2)
                 End Try
 
             End If
@@ -100,6 +113,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     etd.Text = Res
+                    convertedBox2 = etd
 
                     If etd.Text = "0" Then
                         If CInt(Le.Text) > 0 Then
@@ -107,6 +121,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox2)
                 End Try
             End If
             ' These are the same steps for the term selected by RadioButton12, whose mark is in
@@ -120,6 +135,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     Tex2.Text = Res
+                    convertedBox2 = Tex2
 
                     If Tex2.Text = "0" Then
                         If CInt(Le.Text) > 0 Then
@@ -127,29 +143,31 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox2)
                 End Try
             End If
         End If
 
 
-        ' Unticking needs Le to hold a number from an earlier tick, because this conversion is
-        ' outside any Try. A fractional original comes back rounded.
+        ' Unticking restores Le into the box rescaled at ticking, for which Le holds a number. A
+        ' fractional original comes back rounded.
         If CheckBox2.Checked = False Then
-            If frmMain.RadioButton1.Checked = True Then
+            If convertedBox2 Is eta Then
                 eta.Text = CInt(Le.Text)
             End If
-            If frmMain.RadioButton2.Checked = True Then
+            If convertedBox2 Is etb Then
                 etb.Text = CInt(Le.Text)
             End If
-            If frmMain.RadioButton3.Checked = True Then
+            If convertedBox2 Is etc Then
                 etc.Text = CInt(Le.Text)
             End If
-            If frmMain.RadioButton4.Checked = True Then
+            If convertedBox2 Is etd Then
                 etd.Text = CInt(Le.Text)
             End If
-            If frmMain.RadioButton12.Checked = True Then
+            If convertedBox2 Is Tex2 Then
                 Tex2.Text = CInt(Le.Text)
             End If
+            convertedBox2 = Nothing
         End If
     End Sub
 
@@ -162,12 +180,15 @@ Partial Public Class Form2
         If CheckBox3.Checked = True Then
 
             Label1.Text = CheckBox3.Text
-            frmMain.Label6.Text = CInt(TextBox1.Text)
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text)
+            Catch ex As Exception
+            End Try
 
             If frmMain.RadioButton1.Checked = True Then
                 Try
                     ' Lk holds one saved value for the subject, not one per term, so the restore
-                    ' goes to whichever term is selected at untick time.
+                    ' goes to the box rescaled at ticking.
                     Lk.Text = kta.Text
                     Dim Hr As Integer = kta.Text
                     Dim Tow As Integer = TextBox1.Text
@@ -177,6 +198,7 @@ Partial Public Class Form2
                     ' gives 17.5, which becomes 18.
                     Dim Res As Integer = Hr / Tow * Tag
                     kta.Text = Res
+                    convertedBox3 = kta
 
                     If kta.Text = "0" Then
                         If CInt(Lk.Text) > 0 Then
@@ -184,6 +206,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox3)
                 End Try
             End If
 
@@ -197,6 +220,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     ktb.Text = Res
+                    convertedBox3 = ktb
 
                     If ktb.Text = "0" Then
                         If CInt(Lk.Text) > 0 Then
@@ -204,6 +228,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox3)
                 End Try
             End If
 
@@ -216,6 +241,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     ktc.Text = Res
+                    convertedBox3 = ktc
 
                     If ktc.Text = "0" Then
                         If CInt(Lk.Text) > 0 Then
@@ -223,6 +249,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox3)
                 End Try
 
             End If
@@ -237,6 +264,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     ktd.Text = Res
+                    convertedBox3 = ktd
 
                     If ktd.Text = "0" Then
                         If CInt(Lk.Text) > 0 Then
@@ -244,6 +272,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox3)
                 End Try
             End If
             If frmMain.RadioButton12.Checked = True Then
@@ -255,6 +284,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     Tex3.Text = Res
+                    convertedBox3 = Tex3
 
                     If Tex3.Text = "0" Then
                         If CInt(Lk.Text) > 0 Then
@@ -262,28 +292,30 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox3)
                 End Try
             End If
         End If
 
 
-        ' Lk must hold a number from an earlier tick, because this conversion is outside any Try.
+        ' Lk holds a number from the tick that rescaled the box restored here.
         If CheckBox3.Checked = False Then
-            If frmMain.RadioButton1.Checked = True Then
+            If convertedBox3 Is kta Then
                 kta.Text = CInt(Lk.Text)
             End If
-            If frmMain.RadioButton2.Checked = True Then
+            If convertedBox3 Is ktb Then
                 ktb.Text = CInt(Lk.Text)
             End If
-            If frmMain.RadioButton3.Checked = True Then
+            If convertedBox3 Is ktc Then
                 ktc.Text = CInt(Lk.Text)
             End If
-            If frmMain.RadioButton4.Checked = True Then
+            If convertedBox3 Is ktd Then
                 ktd.Text = CInt(Lk.Text)
             End If
-            If frmMain.RadioButton12.Checked = True Then
+            If convertedBox3 Is Tex3 Then
                 Tex3.Text = CInt(Lk.Text)
             End If
+            convertedBox3 = Nothing
         End If
     End Sub
 
@@ -295,12 +327,15 @@ Partial Public Class Form2
         If CheckBox4.Checked = True Then
 
             Label1.Text = CheckBox4.Text
-            frmMain.Label6.Text = CInt(TextBox1.Text)
+            Try
+                frmMain.Label6.Text = CInt(TextBox1.Text)
+            Catch ex As Exception
+            End Try
 
             If frmMain.RadioButton1.Checked = True Then
                 Try
                     ' Lc holds one saved value for the subject, not one per term, so the restore
-                    ' goes to whichever term is selected at untick time.
+                    ' goes to the box rescaled at ticking.
                     Lc.Text = cta.Text
                     Dim Hr As Integer = cta.Text
                     Dim Tow As Integer = TextBox1.Text
@@ -308,6 +343,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     cta.Text = Res
+                    convertedBox4 = cta
 
                     If cta.Text = "0" Then
                         If CInt(Lc.Text) > 0 Then
@@ -315,6 +351,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox4)
                 End Try
             End If
 
@@ -328,6 +365,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     ctb.Text = Res
+                    convertedBox4 = ctb
 
                     If ctb.Text = "0" Then
                         If CInt(Lc.Text) > 0 Then
@@ -335,6 +373,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox4)
                 End Try
             End If
 
@@ -347,6 +386,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     ctc.Text = Res
+                    convertedBox4 = ctc
 
                     If ctc.Text = "0" Then
                         If CInt(Lc.Text) > 0 Then
@@ -354,6 +394,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox4)
                 End Try
 
             End If
@@ -367,6 +408,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     ctd.Text = Res
+                    convertedBox4 = ctd
 
                     If ctd.Text = "0" Then
                         If CInt(Lc.Text) > 0 Then
@@ -374,6 +416,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox4)
                 End Try
             End If
             If frmMain.RadioButton12.Checked = True Then
@@ -385,6 +428,7 @@ Partial Public Class Form2
 
                     Dim Res As Integer = Hr / Tow * Tag
                     Tex4.Text = Res
+                    convertedBox4 = Tex4
 
                     If Tex4.Text = "0" Then
                         If CInt(Lc.Text) > 0 Then
@@ -392,29 +436,31 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
+                    RescaleFailed(ex, CheckBox4)
                 End Try
 
             End If
         End If
 
 
-        ' Lc must hold a number from an earlier tick, because this conversion is outside any Try.
+        ' Lc holds a number from the tick that rescaled the box restored here.
         If CheckBox4.Checked = False Then
-            If frmMain.RadioButton1.Checked = True Then
+            If convertedBox4 Is cta Then
                 cta.Text = CInt(Lc.Text)
             End If
-            If frmMain.RadioButton2.Checked = True Then
+            If convertedBox4 Is ctb Then
                 ctb.Text = CInt(Lc.Text)
             End If
-            If frmMain.RadioButton3.Checked = True Then
+            If convertedBox4 Is ctc Then
                 ctc.Text = CInt(Lc.Text)
             End If
-            If frmMain.RadioButton4.Checked = True Then
+            If convertedBox4 Is ctd Then
                 ctd.Text = CInt(Lc.Text)
             End If
-            If frmMain.RadioButton12.Checked = True Then
+            If convertedBox4 Is Tex4 Then
                 Tex4.Text = CInt(Lc.Text)
             End If
+            convertedBox4 = Nothing
         End If
     End Sub
 End Class
