@@ -147,6 +147,7 @@ Public Class SchoolTests
                    main.Treset.Text = "4321"
                    main.Btivate.PerformClick()
                    Assert.True(main.GroupBox3.Visible)
+                   Assert.False(main.ChangeResetCodeToolStripMenuItem.Enabled)
                    Assert.Equal("1234", main.Tlogpass.Text)
                    main.Tlogpass.Text = "5678"
                    main.Butcance.PerformClick()
@@ -165,6 +166,7 @@ Public Class SchoolTests
                    main.Tmanage.Text = "4321"
                    main.Btivate.PerformClick()
                    Assert.True(main.GroupBox4.Visible)
+                   Assert.False(main.ChangeToolStripMenuItem.Enabled)
                    main.TCNtman.Text = "5555"
                    Using boxes As New Boxes()
                        main.BSave.PerformClick()

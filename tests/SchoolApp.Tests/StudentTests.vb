@@ -50,9 +50,17 @@ Public Class StudentTests
                    Assert.Equal("JOHN", marks.mname.Text)
                    Assert.Equal("100", marks.Label2.Text)
                    marks.mta.Text = "45"
+                   ' An out-of total that is not a number is reported, and the score stays.
+                   marks.TextBox1.Text = "fifty"
+                   marks.gta.Text = "37"
+                   Using boxes As New Boxes()
+                       marks.CheckBox7.Checked = True
+                       Assert.Contains("Score not rescaled", boxes.All)
+                   End Using
+                   Assert.False(marks.CheckBox7.Checked)
+                   Assert.Equal("37", marks.gta.Text)
                    ' 37 out of 50, rescaled to the exam's 100.
                    marks.TextBox1.Text = "50"
-                   marks.gta.Text = "37"
                    marks.CheckBox7.Checked = True
                    Assert.Equal("74", marks.gta.Text)
                    ' 45 of 90 days attended, as a mark out of 100.
@@ -60,6 +68,14 @@ Public Class StudentTests
                    marks.hta.Text = "45"
                    marks.CheckBox8.Checked = True
                    Assert.Equal("50", marks.hta.Text)
+                   ' Unticking after the term changed on the main screen gives the days back to
+                   ' the box that was converted, and leaves the other term's box alone.
+                   Dim second As String = marks.htb.Text
+                   main.RadioButton2.Checked = True
+                   marks.CheckBox8.Checked = False
+                   Assert.Equal({"45", second}, {marks.hta.Text, marks.htb.Text})
+                   main.RadioButton1.Checked = True
+                   marks.CheckBox8.Checked = True
                    marks.ButtoSAVE.PerformClick()
 
                    Assert.True(marks.IsDisposed)
@@ -90,6 +106,7 @@ Public Class StudentTests
                        student.ButtoSAVE.PerformClick()
                        Assert.Contains("admission number in use", boxes.All)
                    End Using
+                   Assert.False(student.IsDisposed)
                    Assert.Equal("JOHN", Pupil(1)("FullName"))
                    Assert.Equal(3, SchoolData.schoolData.DataModule.Getpupils().Tables("school").Rows.Count)
                End Sub)
