@@ -32,17 +32,15 @@ Partial Public Class frmMain
         dgPupils.TableStyles.Clear()
         dgPupils.TableStyles.Add(dtpupil)
     End Sub
-    Friend Sub LoadDSE()
-        dsPupils = SchoolData.schoolData.DataModule.GetSDET()
-        Dim dsExample As New DataSet
+    Friend Sub LoadStudentDetails()
+        dsPupils = SchoolData.schoolData.DataModule.GetStudentDetails()
         DataGridView1.DataSource = dsPupils
         DataGridView1.DataMember = "school"
         DataGridView1.ReadOnly = False
         DataGridView1.EditMode = DataGridViewEditMode.EditOnKeystroke
     End Sub
-    Friend Sub LoaWa()
-        dsPupils = SchoolData.schoolData.DataModule.GetNewPil()
-        Dim dsExample As New DataSet
+    Friend Sub LoadNewStudentDetails()
+        dsPupils = SchoolData.schoolData.DataModule.GetNewStudentDetails()
         DataGridView2.DataSource = dsPupils
         DataGridView2.DataMember = "school"
         DataGridView2.ReadOnly = False
@@ -193,8 +191,8 @@ Partial Public Class frmMain
         End If
 
         Try
-            ' BindingContext below needs dsPupils, which is set by LoadData, LoadDSE or LoaWa.
-            ' Whichever ran last decides the data bound here.
+            ' BindingContext below needs dsPupils, which is set by LoadData, LoadStudentDetails or
+            ' LoadNewStudentDetails. Whichever ran last decides the data bound here.
             If IsNothing(dsPupils) Then Exit Sub
             Dim cm As CurrencyManager = Me.BindingContext(dsPupils, "school")
             Dim pRowView As DataRowView = cm.Current

@@ -192,10 +192,10 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' LoadDSE runs first, so the student data is loaded before the grid is configured below.
+    ''' LoadStudentDetails runs first, so the student data is loaded before the grid is configured below.
     ''' </summary>
     Private Sub StudentDetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StudentDetailsToolStripMenuItem.Click
-        LoadDSE()
+        LoadStudentDetails()
         GroupBox6.Visible = True
         CheckBox1.Enabled = False
         ' The year-change forms are closed and disposed when the student view opens. A later

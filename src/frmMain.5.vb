@@ -192,7 +192,7 @@ Partial Public Class frmMain
         Dim lines() As String = Clipboard.GetText().TrimEnd(ControlChars.Cr, ControlChars.Lf).Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
         Try
             If RadioButton13.Checked = True Then
-                LoaWa()
+                LoadNewStudentDetails()
                 With dsPupils.Tables("school")
                     For Each line As String In lines
                         Dim cells() As String = line.Split(ControlChars.Tab)
@@ -244,7 +244,7 @@ Partial Public Class frmMain
         Button13.Visible = False
         Button9.Visible = True
         Button10.Visible = True
-        LoadDSE()
+        LoadStudentDetails()
     End Sub
 
     ''' <summary>

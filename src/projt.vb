@@ -87,7 +87,7 @@ Public Class projt
 
     ''' <summary>Moves every student up (1) or down (-1) one class, with the class at the front of the stream.</summary>
     Private Sub MoveClasses(ByVal stepBy As Integer)
-        Dim ds As DataSet = SchoolData.schoolData.DataModule.GetSDET()
+        Dim ds As DataSet = SchoolData.schoolData.DataModule.GetStudentDetails()
         For Each row As DataRow In ds.Tables("school").Rows
             Dim form As String = If(IsDBNull(row("Form")), "", CStr(row("Form")))
             Dim n As Integer = Array.IndexOf(CLASSES, form)
@@ -108,7 +108,7 @@ Public Class projt
             Dim boxes() As TextBox = {.St1TextBox, .St2TextBox, .St3TextBox, .St4TextBox, .St5TextBox, .St6TextBox}
             Dim olds() As String = (From box In boxes Select box.Text).ToArray()
             Dim news() As String = {.Lsta.Text, .Lstb.Text, .Lstc.Text, .Lstd.Text, .Lste.Text, .Lstf.Text}
-            Dim ds As DataSet = SchoolData.schoolData.DataModule.GetSDET()
+            Dim ds As DataSet = SchoolData.schoolData.DataModule.GetStudentDetails()
             For Each row As DataRow In ds.Tables("school").Rows
                 If Not IsDBNull(row("Form")) AndAlso Not IsDBNull(row("stream")) AndAlso CStr(row("stream")).StartsWith(CStr(row("Form"))) Then
                     Dim i As Integer = Array.IndexOf(olds, CStr(row("stream")).Substring(CStr(row("Form")).Length))

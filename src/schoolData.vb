@@ -13,10 +13,10 @@ Namespace Global.SchoolData
         Protected Const PRODUCT_TABLE As String = "school"
 
         ''' <summary>
-        ''' The students' details (GetSDET, GetNewPil), in the order of the grid's headers: ADM NO.,
-        ''' NAME, GENDER, CLASS, STREAM, HOUSE, CLUBS, PARENTNAME, KCPEMARKS, FEE BALANCE. No column
-        ''' is named for gender, house, clubs or KCPE marks, so the spare columns l, m, n and o hold
-        ''' them.
+        ''' The students' details (GetStudentDetails, GetNewStudentDetails), in the order of the
+        ''' grid's headers: ADM NO., NAME, GENDER, CLASS, STREAM, HOUSE, CLUBS, PARENTNAME, KCPEMARKS,
+        ''' FEE BALANCE. No column is named for gender, house, clubs or KCPE marks, so the spare
+        ''' columns l, m, n and o hold them.
         ''' </summary>
         Private Const DETAILS As String = "[ID], [FullName], [l], [Form], [stream], [m], [n], [ParentName], [o], [Balance]"
 
@@ -56,12 +56,12 @@ Namespace Global.SchoolData
         End Function
 
         ''' <summary>The student-details grid: every student, with the ten columns of DETAILS.</summary>
-        Public Function GetSDET() As DataSet
+        Public Function GetStudentDetails() As DataSet
             Return Fetch("SELECT " & DETAILS & " FROM [school] ORDER BY [ID]")
         End Function
 
-        ''' <summary>The columns of GetSDET with no rows, for pasting new students into.</summary>
-        Public Function GetNewPil() As DataSet
+        ''' <summary>The columns of GetStudentDetails with no rows, for pasting new students into.</summary>
+        Public Function GetNewStudentDetails() As DataSet
             Return Fetch("SELECT " & DETAILS & " FROM [school] WHERE 0 = 1")
         End Function
 

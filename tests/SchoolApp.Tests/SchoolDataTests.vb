@@ -56,12 +56,12 @@ Public Class SchoolDataTests
     <Fact>
     Public Sub DetailsHaveTheTenColumnsOfTheGridAndPastedStudentsAreSaved()
         Dim data As SchoolData.schoolData = Module1()
-        Dim pasted As DataSet = data.GetNewPil()
+        Dim pasted As DataSet = data.GetNewStudentDetails()
         Assert.Equal(0, pasted.Tables("school").Rows.Count)
         pasted.Tables("school").Rows.Add(7D, "ANN", "F", "F3", "F3EAST", "KENYA", "MUSIC", "PAUL", "350", "1200")
         data.Savepupils(pasted)
 
-        Dim details As DataTable = data.GetSDET().Tables("school")
+        Dim details As DataTable = data.GetStudentDetails().Tables("school")
         Assert.Equal(10, details.Columns.Count)
         Assert.Equal({"7", "ANN", "F", "F3", "F3EAST", "KENYA", "MUSIC", "PAUL", "350", "1200"}, details.Select("ID = 7")(0).ItemArray.Select(Function(v) CStr(v)))
     End Sub
