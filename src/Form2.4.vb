@@ -429,15 +429,15 @@ Partial Public Class Form2
                     ' The unscaled score is stored before the box is overwritten, so unticking can
                     ' restore it.
                     Ljg.Text = gta.Text
-                    Dim osc As Integer = Me.gta.Text()
-                    Dim ost As Integer = Me.TextBox1.Text
-                    Dim ott As Integer = Me.Label2.Text
-                    ' Rescales from maximum ost to maximum ott. "/" divides as floating point, and
+                    Dim score As Integer = Me.gta.Text()
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim target As Integer = Me.Label2.Text
+                    ' Rescales from maximum outOf to maximum target. "/" divides as floating point, and
                     ' assigning to Integer rounds to nearest, with halves going to the even
                     ' number. For example, 37 out of 50 on a 100 scale is 74, and 7 out of 60 is
                     ' 11.67, which becomes 12.
-                    Dim tot As Integer = osc / ost * ott
-                    gta.Text = tot
+                    Dim scaled As Integer = score / outOf * target
+                    gta.Text = scaled
                     convertedBox7 = gta
                     ' A positive score that rounds down to 0 is raised to 1, so a mark never
                     ' disappears through scaling. For example, 1 out of 300 on a 100 scale is
@@ -459,13 +459,13 @@ Partial Public Class Form2
                 Try
 
                     Ljg.Text = Me.gtb.Text
-                    Dim osc As Integer = Me.gtb.Text()
-                    Dim ost As Integer = Me.TextBox1.Text
-                    Dim ott As Integer = Me.Label2.Text
+                    Dim score As Integer = Me.gtb.Text()
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim target As Integer = Me.Label2.Text
                     ' Same rescale as the first term: 37 out of 50 on a 100 scale gives 74, and a
                     ' positive score never falls to 0.
-                    Dim tot As Integer = osc / ost * ott
-                    Me.gtb.Text = tot
+                    Dim scaled As Integer = score / outOf * target
+                    Me.gtb.Text = scaled
                     convertedBox7 = gtb
                     If gtb.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then gtb.Text = "1"
@@ -484,13 +484,13 @@ Partial Public Class Form2
                 Try
 
                     Ljg.Text = Me.gtc.Text
-                    Dim osc As Integer = Me.gtc.Text()
-                    Dim ost As Integer = Me.TextBox1.Text
-                    Dim ott As Integer = Me.Label2.Text
+                    Dim score As Integer = Me.gtc.Text()
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim target As Integer = Me.Label2.Text
                     ' Same rescale as the first term: 37 out of 50 on a 100 scale gives 74, and a
                     ' positive score never falls to 0.
-                    Dim tot As Integer = osc / ost * ott
-                    Me.gtc.Text = tot
+                    Dim scaled As Integer = score / outOf * target
+                    Me.gtc.Text = scaled
                     convertedBox7 = gtc
                     If gtc.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then gtc.Text = "1"
@@ -508,13 +508,13 @@ Partial Public Class Form2
                 Try
 
                     Ljg.Text = Me.gtd.Text
-                    Dim osc As Integer = Me.gtd.Text()
-                    Dim ost As Integer = Me.TextBox1.Text
-                    Dim ott As Integer = Me.Label2.Text
+                    Dim score As Integer = Me.gtd.Text()
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim target As Integer = Me.Label2.Text
                     ' Same rescale as the first term: 37 out of 50 on a 100 scale gives 74, and a
                     ' positive score never falls to 0.
-                    Dim tot As Integer = osc / ost * ott
-                    Me.gtd.Text = tot
+                    Dim scaled As Integer = score / outOf * target
+                    Me.gtd.Text = scaled
                     convertedBox7 = gtd
                     If gtd.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then gtd.Text = "1"
@@ -532,13 +532,13 @@ Partial Public Class Form2
                 Try
 
                     Ljg.Text = Tex7.Text
-                    Dim osc As Integer = Me.Tex7.Text()
-                    Dim ost As Integer = Me.TextBox1.Text
-                    Dim ott As Integer = Me.Label2.Text
+                    Dim score As Integer = Me.Tex7.Text()
+                    Dim outOf As Integer = Me.TextBox1.Text
+                    Dim target As Integer = Me.Label2.Text
                     ' Tex7 is rescaled with the same formula and the same 0-to-1 rule as the term
                     ' scores.
-                    Dim tot As Integer = osc / ost * ott
-                    Me.Tex7.Text = tot
+                    Dim scaled As Integer = score / outOf * target
+                    Me.Tex7.Text = scaled
                     convertedBox7 = Tex7
                     If Tex7.Text = "0" Then
                         If CInt(Ljg.Text) > 0 Then Tex7.Text = "1"

@@ -16,7 +16,7 @@ Partial Public Class Form2
         If CheckBox8.Checked Then
             Label1.Text = CheckBox8.Text
 
-            Dim total As Integer
+            Dim mark As Integer
             ' If TextBox1 does not hold a number, the box is unticked again before any term is
             ' changed.
             Try
@@ -33,8 +33,8 @@ Partial Public Class Form2
                     ' The day count is saved before the box is overwritten further down. Unticking
                     ' reads it back, so this line must stay ahead of that assignment.
                     Lh.Text = hta.Text
-                    Dim hta_ = CInt(hta.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(hta.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     ' "/" divides as Double, and storing into the Integer rounds to the nearest
                     ' whole number, with halves going to the even one. With max 10: 45 of 90 days
@@ -42,8 +42,8 @@ Partial Public Class Form2
                     ' 0.5, stored as 0. If the total is 0 days, the result is Infinity or NaN,
                     ' which overflows the Integer. The Catch then tells the user and unticks the box,
                     ' which still holds its day count.
-                    total = hta_ / total_ * maxnumber
-                    hta.Text = total
+                    mark = days / totalDays * maxnumber
+                    hta.Text = mark
                     convertedBox8 = hta
                     ' A result rounded down to 0 becomes 1 when the saved day count is above 0, so
                     ' attending at all always shows at least 1. With 0 days attended the mark
@@ -61,11 +61,11 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked Then
                 Try
                     Lh.Text = htb.Text
-                    Dim hta_ = CInt(htb.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(htb.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    htb.Text = total
+                    mark = days / totalDays * maxnumber
+                    htb.Text = mark
                     convertedBox8 = htb
                     If htb.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
@@ -80,11 +80,11 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked Then
                 Try
                     Lh.Text = htc.Text
-                    Dim hta_ = CInt(htc.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(htc.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    htc.Text = total
+                    mark = days / totalDays * maxnumber
+                    htc.Text = mark
                     convertedBox8 = htc
                     If htc.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
@@ -99,11 +99,11 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked Then
                 Try
                     Lh.Text = htd.Text
-                    Dim hta_ = CInt(htd.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(htd.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    htd.Text = total
+                    mark = days / totalDays * maxnumber
+                    htd.Text = mark
                     convertedBox8 = htd
                     If htd.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
@@ -119,11 +119,11 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked Then
                 Try
                     Lh.Text = Tex8.Text
-                    Dim hta_ = CInt(Tex8.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(Tex8.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    Tex8.Text = total
+                    mark = days / totalDays * maxnumber
+                    Tex8.Text = mark
                     convertedBox8 = Tex8
                     If Tex8.Text = "0" Then
                         If CInt(Lh.Text) > 0 Then
@@ -167,7 +167,7 @@ Partial Public Class Form2
         If CheckBox9.Checked Then
             Label1.Text = CheckBox9.Text
 
-            Dim total As Integer
+            Dim mark As Integer
             Try
                 frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
             Catch ex As Exception
@@ -179,13 +179,13 @@ Partial Public Class Form2
                 Try
                     ' Must run before the box is overwritten, since unticking restores from Lr.
                     Lr.Text = rta.Text
-                    Dim hta_ = CInt(rta.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(rta.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     ' Same rounding as in CheckBox8: 9 of 180 days with max 10 is 0.5, stored as
                     ' 0, then raised to 1 below.
-                    total = hta_ / total_ * maxnumber
-                    rta.Text = total
+                    mark = days / totalDays * maxnumber
+                    rta.Text = mark
                     convertedBox9 = rta
                     If rta.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
@@ -200,11 +200,11 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked Then
                 Try
                     Lr.Text = rtb.Text
-                    Dim hta_ = CInt(rtb.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(rtb.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    rtb.Text = total
+                    mark = days / totalDays * maxnumber
+                    rtb.Text = mark
                     convertedBox9 = rtb
                     If rtb.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
@@ -220,11 +220,11 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked Then
                 Try
                     Lr.Text = rtc.Text
-                    Dim hta_ = CInt(rtc.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(rtc.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    rtc.Text = total
+                    mark = days / totalDays * maxnumber
+                    rtc.Text = mark
                     convertedBox9 = rtc
                     If rtc.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
@@ -240,11 +240,11 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked Then
                 Try
                     Lr.Text = rtd.Text
-                    Dim hta_ = CInt(rtd.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(rtd.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    rtd.Text = total
+                    mark = days / totalDays * maxnumber
+                    rtd.Text = mark
                     convertedBox9 = rtd
                     If rtd.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
@@ -260,11 +260,11 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked Then
                 Try
                     Lr.Text = Tex9.Text
-                    Dim hta_ = CInt(Tex9.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(Tex9.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    Tex9.Text = total
+                    mark = days / totalDays * maxnumber
+                    Tex9.Text = mark
                     convertedBox9 = Tex9
                     If Tex9.Text = "0" Then
                         If CInt(Lr.Text) > 0 Then
@@ -307,7 +307,7 @@ Partial Public Class Form2
         If CheckBox10.Checked Then
             Label1.Text = CheckBox10.Text
 
-            Dim total As Integer
+            Dim mark As Integer
             Try
                 frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
             Catch ex As Exception
@@ -319,13 +319,13 @@ Partial Public Class Form2
                 Try
                     ' Must run before the box is overwritten, since unticking restores from Ls.
                     Ls.Text = sta.Text
-                    Dim hta_ = CInt(sta.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(sta.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
                     ' Same rounding as in CheckBox8. A total of 0 days overflows the Integer, and
                     ' the box keeps its days.
-                    total = hta_ / total_ * maxnumber
-                    sta.Text = total
+                    mark = days / totalDays * maxnumber
+                    sta.Text = mark
                     convertedBox10 = sta
                     If sta.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
@@ -342,11 +342,11 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked Then
                 Try
                     Ls.Text = stb.Text
-                    Dim hta_ = CInt(stb.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(stb.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    stb.Text = total
+                    mark = days / totalDays * maxnumber
+                    stb.Text = mark
                     convertedBox10 = stb
                     If stb.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
@@ -363,11 +363,11 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked Then
                 Try
                     Ls.Text = stc.Text
-                    Dim hta_ = CInt(stc.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(stc.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    stc.Text = total
+                    mark = days / totalDays * maxnumber
+                    stc.Text = mark
                     convertedBox10 = stc
                     If stc.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
@@ -383,11 +383,11 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked Then
                 Try
                     Ls.Text = std.Text
-                    Dim hta_ = CInt(std.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(std.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    std.Text = total
+                    mark = days / totalDays * maxnumber
+                    std.Text = mark
                     convertedBox10 = std
                     If std.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then
@@ -403,11 +403,11 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked Then
                 Try
                     Ls.Text = Tex10.Text
-                    Dim hta_ = CInt(Tex10.Text)  'Days HERE
-                    Dim total_ = CInt(TextBox1.Text) 'Total School Days
+                    Dim days = CInt(Tex10.Text)  'Days HERE
+                    Dim totalDays = CInt(TextBox1.Text) 'Total School Days
                     Dim maxnumber = CInt(Label2.Text) 'Max Number
-                    total = hta_ / total_ * maxnumber
-                    Tex10.Text = total
+                    mark = days / totalDays * maxnumber
+                    Tex10.Text = mark
                     convertedBox10 = Tex10
                     If Tex10.Text = "0" Then
                         If CInt(Ls.Text) > 0 Then

@@ -29,13 +29,13 @@ Partial Public Class Form2
                     Me.Lar.Text = ata.Text
                     Dim obtained As Integer = Me.ata.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
+                    Dim target As Integer = Me.Label2.Text
                     ' Dividing with / gives a Double, and assigning it to an Integer rounds to
                     ' nearest with ties to even. For example, 7 of 20 rescaled to 10 is 3.5 and is
                     ' stored as 4, while 5 of 20 rescaled to 10 is 2.5 and is stored as 2. A zero
                     ' TextBox1 makes the quotient infinite or NaN, so the conversion throws and
                     ' the field keeps its value.
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.ata.Text = scaled
                     convertedBox11 = ata
                     ' Text is compared with "0" right after an Integer was written to it, so it
@@ -57,8 +57,8 @@ Partial Public Class Form2
                     Me.Lar.Text = atb.Text
                     Dim obtained As Integer = Me.atb.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.atb.Text = scaled
                     convertedBox11 = atb
                     If Me.atb.Text = "0" Then
@@ -76,8 +76,8 @@ Partial Public Class Form2
                     Me.Lar.Text = Me.atc.Text
                     Dim obtained As Integer = Me.atc.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.atc.Text = scaled
                     convertedBox11 = atc
                     If Me.atc.Text = "0" Then
@@ -96,8 +96,8 @@ Partial Public Class Form2
                     Me.Lar.Text = Me.atd.Text
                     Dim obtained As Integer = Me.atd.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.atd.Text = scaled
                     convertedBox11 = atd
                     If Me.atd.Text = "0" Then
@@ -116,8 +116,8 @@ Partial Public Class Form2
                     Me.Lar.Text = Me.Tex11.Text
                     Dim obtained As Integer = Me.Tex11.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.Tex11.Text = scaled
                     convertedBox11 = Tex11
                     If Me.Tex11.Text = "0" Then
@@ -181,8 +181,8 @@ Partial Public Class Form2
                     Me.Laco.Text = q1.Text
                     Dim obtained As Integer = Me.q1.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.q1.Text = scaled
                     convertedBox12 = q1
                     If Me.q1.Text = "0" Then
@@ -200,8 +200,8 @@ Partial Public Class Form2
                     Me.Laco.Text = q2.Text
                     Dim obtained As Integer = Me.q2.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.q2.Text = scaled
                     convertedBox12 = q2
                     If Me.q2.Text = "0" Then
@@ -220,8 +220,8 @@ Partial Public Class Form2
                     Me.Laco.Text = Me.q3.Text
                     Dim obtained As Integer = Me.q3.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.q3.Text = scaled
                     convertedBox12 = q3
                     If Me.q3.Text = "0" Then
@@ -239,8 +239,8 @@ Partial Public Class Form2
                     Me.Laco.Text = q4.Text
                     Dim obtained As Integer = Me.q4.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.q4.Text = scaled
                     convertedBox12 = q4
                     If Me.q4.Text = "0" Then
@@ -258,8 +258,8 @@ Partial Public Class Form2
                     Me.Laco.Text = Me.Tex12.Text
                     Dim obtained As Integer = Me.Tex12.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.Tex12.Text = scaled
                     convertedBox12 = Tex12
                     If Me.Tex12.Text = "0" Then
@@ -319,8 +319,8 @@ Partial Public Class Form2
                     Me.Lm.Text = Me.mta.Text
                     Dim obtained As Integer = Me.mta.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.mta.Text = scaled
                     convertedBox1 = mta
                     If Me.mta.Text = "0" Then
@@ -338,8 +338,8 @@ Partial Public Class Form2
                     Me.Lm.Text = Me.mtb.Text
                     Dim obtained As Integer = Me.mtb.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.mtb.Text = scaled
                     convertedBox1 = mtb
                     If Me.mtb.Text = "0" Then
@@ -357,8 +357,8 @@ Partial Public Class Form2
                     Me.Lm.Text = Me.mtc.Text
                     Dim obtained As Integer = Me.mtc.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.mtc.Text = scaled
                     convertedBox1 = mtc
                     If Me.mtc.Text = "0" Then
@@ -376,8 +376,8 @@ Partial Public Class Form2
                     Me.Lm.Text = Me.mtd.Text
                     Dim obtained As Integer = Me.mtd.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.mtd.Text = scaled
                     convertedBox1 = mtd
                     If Me.mtd.Text = "0" Then
@@ -395,8 +395,8 @@ Partial Public Class Form2
                     Me.Lm.Text = Me.Tex1.Text
                     Dim obtained As Integer = Me.Tex1.Text
                     Dim outOf As Integer = Me.TextBox1.Text
-                    Dim chs As Integer = Me.Label2.Text
-                    Dim scaled As Integer = obtained / outOf * chs
+                    Dim target As Integer = Me.Label2.Text
+                    Dim scaled As Integer = obtained / outOf * target
                     Me.Tex1.Text = scaled
                     convertedBox1 = Tex1
                     If Me.Tex1.Text = "0" Then

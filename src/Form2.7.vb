@@ -33,17 +33,17 @@ Partial Public Class Form2
                     ' Each text converts to Integer with rounding, so a fractional mark or total
                     ' is rounded before scaling. A blank or non-numeric value throws, and the
                     ' Catch reports it and unticks the box, leaving the mark as it was.
-                    Dim Hr As Integer = eta.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = eta.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
                     ' / is floating-point division, so the ratio is not truncated. The Double
                     ' result rounds to the nearest integer, with halves going to the even number.
                     ' For example, mark 7 out of 20 scaled to 50 is 17.5, which becomes 18; mark 5
                     ' out of 20 scaled to 10 is 2.5, which becomes 2. An out-of total of 0 yields
                     ' Infinity or NaN, whose conversion throws and is reported below.
-                    Dim Res As Integer = Hr / Tow * Tag
-                    eta.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    eta.Text = scaled
                     convertedBox2 = eta
 
                     ' This keeps a nonzero mark from vanishing through rounding: 1 out of 100
@@ -63,12 +63,12 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked = True Then
                 Try
                     Le.Text = etb.Text
-                    Dim Hr As Integer = etb.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = etb.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    etb.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    etb.Text = scaled
                     convertedBox2 = etb
 
                     If etb.Text = "0" Then
@@ -84,12 +84,12 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked = True Then
                 Try
                     Le.Text = etc.Text
-                    Dim Hr As Integer = etc.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = etc.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    etc.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    etc.Text = scaled
                     convertedBox2 = etc
 
                     If etc.Text = "0" Then
@@ -107,12 +107,12 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked = True Then
                 Try
                     Le.Text = etd.Text
-                    Dim Hr As Integer = etd.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = etd.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    etd.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    etd.Text = scaled
                     convertedBox2 = etd
 
                     If etd.Text = "0" Then
@@ -129,12 +129,12 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked = True Then
                 Try
                     Le.Text = Tex2.Text
-                    Dim Hr As Integer = Tex2.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = Tex2.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    Tex2.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    Tex2.Text = scaled
                     convertedBox2 = Tex2
 
                     If Tex2.Text = "0" Then
@@ -190,14 +190,14 @@ Partial Public Class Form2
                     ' Lk holds one saved value for the subject, not one per term, so the restore
                     ' goes to the box rescaled at ticking.
                     Lk.Text = kta.Text
-                    Dim Hr As Integer = kta.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = kta.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
                     ' The rounding is the same as in CheckBox2: mark 7 out of 20 scaled to 50
                     ' gives 17.5, which becomes 18.
-                    Dim Res As Integer = Hr / Tow * Tag
-                    kta.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    kta.Text = scaled
                     convertedBox3 = kta
 
                     If kta.Text = "0" Then
@@ -214,12 +214,12 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked = True Then
                 Try
                     Lk.Text = ktb.Text
-                    Dim Hr As Integer = ktb.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = ktb.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    ktb.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    ktb.Text = scaled
                     convertedBox3 = ktb
 
                     If ktb.Text = "0" Then
@@ -235,12 +235,12 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked = True Then
                 Try
                     Lk.Text = ktc.Text
-                    Dim Hr As Integer = ktc.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = ktc.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    ktc.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    ktc.Text = scaled
                     convertedBox3 = ktc
 
                     If ktc.Text = "0" Then
@@ -258,12 +258,12 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked = True Then
                 Try
                     Lk.Text = ktd.Text
-                    Dim Hr As Integer = ktd.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = ktd.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    ktd.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    ktd.Text = scaled
                     convertedBox3 = ktd
 
                     If ktd.Text = "0" Then
@@ -278,12 +278,12 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked = True Then
                 Try
                     Lk.Text = Tex3.Text
-                    Dim Hr As Integer = Tex3.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = Tex3.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    Tex3.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    Tex3.Text = scaled
                     convertedBox3 = Tex3
 
                     If Tex3.Text = "0" Then
@@ -337,12 +337,12 @@ Partial Public Class Form2
                     ' Lc holds one saved value for the subject, not one per term, so the restore
                     ' goes to the box rescaled at ticking.
                     Lc.Text = cta.Text
-                    Dim Hr As Integer = cta.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = cta.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    cta.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    cta.Text = scaled
                     convertedBox4 = cta
 
                     If cta.Text = "0" Then
@@ -359,12 +359,12 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked = True Then
                 Try
                     Lc.Text = ctb.Text
-                    Dim Hr As Integer = ctb.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = ctb.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    ctb.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    ctb.Text = scaled
                     convertedBox4 = ctb
 
                     If ctb.Text = "0" Then
@@ -380,12 +380,12 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked = True Then
                 Try
                     Lc.Text = ctc.Text
-                    Dim Hr As Integer = ctc.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = ctc.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    ctc.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    ctc.Text = scaled
                     convertedBox4 = ctc
 
                     If ctc.Text = "0" Then
@@ -402,12 +402,12 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked = True Then
                 Try
                     Lc.Text = ctd.Text
-                    Dim Hr As Integer = ctd.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = ctd.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    ctd.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    ctd.Text = scaled
                     convertedBox4 = ctd
 
                     If ctd.Text = "0" Then
@@ -422,12 +422,12 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked = True Then
                 Try
                     Lc.Text = Tex4.Text
-                    Dim Hr As Integer = Tex4.Text
-                    Dim Tow As Integer = TextBox1.Text
-                    Dim Tag As Integer = Label2.Text
+                    Dim mark As Integer = Tex4.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
 
-                    Dim Res As Integer = Hr / Tow * Tag
-                    Tex4.Text = Res
+                    Dim scaled As Integer = mark / outOf * target
+                    Tex4.Text = scaled
                     convertedBox4 = Tex4
 
                     If Tex4.Text = "0" Then

@@ -21,14 +21,14 @@ Partial Public Class Form2
                     ' Lb keeps the raw mark so that unchecking can put it back. It holds one value
                     ' only, taken from the last rescale.
                     Lb.Text = bta.Text
-                    Dim mt As Integer = bta.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
+                    Dim mark As Integer = bta.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
                     ' VB's "/" divides as Double, and assigning to Integer rounds half to even.
                     ' For example, raw 5 out of 8 rescaled to a maximum of 100 gives 62.5, stored
                     ' as 62, while 7 out of 8 gives 87.5, stored as 88.
-                    Dim j As Integer = (mt / nt) * maxttl
-                    bta.Text = j
+                    Dim scaled As Integer = (mark / outOf) * target
+                    bta.Text = scaled
                     convertedBox5 = bta
                     ' A positive raw mark never shows as 0 after rescaling. Raw 1 out of 300
                     ' scaled to 100 gives 0.33, which rounds to 0 and is then raised to 1.
@@ -43,11 +43,11 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked = True Then
                 Try
                     Lb.Text = btb.Text
-                    Dim mt As Integer = btb.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    btb.Text = j
+                    Dim mark As Integer = btb.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    btb.Text = scaled
                     convertedBox5 = btb
                     If btb.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then btb.Text = "1"
@@ -60,11 +60,11 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked = True Then
                 Try
                     Lb.Text = btc.Text
-                    Dim mt As Integer = btc.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    btc.Text = j
+                    Dim mark As Integer = btc.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    btc.Text = scaled
                     convertedBox5 = btc
                     If btc.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then btc.Text = "1"
@@ -77,11 +77,11 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked = True Then
                 Try
                     Lb.Text = btd.Text
-                    Dim mt As Integer = btd.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    btd.Text = j
+                    Dim mark As Integer = btd.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    btd.Text = scaled
                     convertedBox5 = btd
                     If btd.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then btd.Text = "1"
@@ -93,11 +93,11 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked = True Then
                 Try
                     Lb.Text = Tex5.Text
-                    Dim mt As Integer = Tex5.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    Tex5.Text = j
+                    Dim mark As Integer = Tex5.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    Tex5.Text = scaled
                     convertedBox5 = Tex5
                     If Tex5.Text = "0" Then
                         If CInt(Lb.Text) > 0 Then Tex5.Text = "1"
@@ -135,11 +135,11 @@ Partial Public Class Form2
                     ' the mark box keeps its text. The conversion throws when TextBox1 is 0, since
                     ' the quotient is then infinite or NaN.
                     Lp.Text = pta.Text
-                    Dim mt As Integer = pta.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    pta.Text = j
+                    Dim mark As Integer = pta.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    pta.Text = scaled
                     convertedBox6 = pta
                     If pta.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then pta.Text = "1"
@@ -152,11 +152,11 @@ Partial Public Class Form2
             If frmMain.RadioButton2.Checked = True Then
                 Try
                     Lp.Text = ptb.Text
-                    Dim mt As Integer = ptb.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    ptb.Text = j
+                    Dim mark As Integer = ptb.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    ptb.Text = scaled
                     convertedBox6 = ptb
                     If ptb.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then ptb.Text = "1"
@@ -169,11 +169,11 @@ Partial Public Class Form2
             If frmMain.RadioButton3.Checked = True Then
                 Try
                     Lp.Text = ptc.Text
-                    Dim mt As Integer = ptc.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    ptc.Text = j
+                    Dim mark As Integer = ptc.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    ptc.Text = scaled
                     convertedBox6 = ptc
                     If ptc.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then ptc.Text = "1"
@@ -186,11 +186,11 @@ Partial Public Class Form2
             If frmMain.RadioButton4.Checked = True Then
                 Try
                     Lp.Text = ptd.Text
-                    Dim mt As Integer = ptd.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    ptd.Text = j
+                    Dim mark As Integer = ptd.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    ptd.Text = scaled
                     convertedBox6 = ptd
                     If ptd.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then ptd.Text = "1"
@@ -202,11 +202,11 @@ Partial Public Class Form2
             If frmMain.RadioButton12.Checked = True Then
                 Try
                     Lp.Text = Tex6.Text
-                    Dim mt As Integer = Tex6.Text
-                    Dim nt As Integer = TextBox1.Text
-                    Dim maxttl As Integer = Label2.Text
-                    Dim j As Integer = (mt / nt) * maxttl
-                    Tex6.Text = j
+                    Dim mark As Integer = Tex6.Text
+                    Dim outOf As Integer = TextBox1.Text
+                    Dim target As Integer = Label2.Text
+                    Dim scaled As Integer = (mark / outOf) * target
+                    Tex6.Text = scaled
                     convertedBox6 = Tex6
                     If Tex6.Text = "0" Then
                         If CInt(Lp.Text) > 0 Then Tex6.Text = "1"
