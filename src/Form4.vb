@@ -17,8 +17,8 @@ Public Class Form4
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Texmotto.SelectAll()
-        Dim nvari As Integer
-        nvari = Me.Texmotto.TextLength
+        Dim mottoLength As Integer
+        mottoLength = Me.Texmotto.TextLength
         Me.Texmotto.DeselectAll()
 
         ' Pads with 30 spaces and keeps the rightmost 30 characters, so the motto is right-aligned
@@ -30,7 +30,7 @@ Public Class Form4
         Try
             ' The box allows 30 characters, so longer text can only come from code. Such text is
             ' kept as is.
-            If nvari < 31 Then
+            If mottoLength < 31 Then
                 Me.Tfity.Text = Microsoft.VisualBasic.Right(Me.Tfity.Text, 30)
                 Me.Texmotto.Text = Me.Tfity.Text
             End If

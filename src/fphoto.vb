@@ -18,7 +18,6 @@ Partial Public Class fphoto
         dsPupils = SchoolData.schoolData.DataModule.GetSphotos()
 
         'DATABIND
-        Dim DpSet As New DataSet
         Dsphots.DataSource = dsPupils
         Dsphots.DataMember = PRODUCT_TABLE
         Dsphots.ReadOnly = True
