@@ -22,8 +22,7 @@ Partial Public Class Form2
             Try
                 frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
             Catch ex As Exception
-                System.Windows.Forms.MessageBox.Show("Total school days must be a number.")
-                CheckBox8.Checked = False
+                DaysNotConverted("Total school days must be a number.", CheckBox8)
                 Exit Sub
             End Try
             ' The radio buttons on frmMain pick the term, and only the branch for the checked one
@@ -54,8 +53,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox8.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox8)
                 End Try
             End If
             If frmMain.RadioButton2.Checked Then
@@ -73,8 +71,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox8.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox8)
                 End Try
             End If
             If frmMain.RadioButton3.Checked Then
@@ -92,8 +89,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox8.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox8)
                 End Try
             End If
             If frmMain.RadioButton4.Checked Then
@@ -112,8 +108,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox8.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox8)
                 End Try
             End If
             If frmMain.RadioButton12.Checked Then
@@ -132,8 +127,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox8.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox8)
                 End Try
             End If
 
@@ -171,8 +165,7 @@ Partial Public Class Form2
             Try
                 frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
             Catch ex As Exception
-                System.Windows.Forms.MessageBox.Show("Total school days must be a number.")
-                CheckBox9.Checked = False
+                DaysNotConverted("Total school days must be a number.", CheckBox9)
                 Exit Sub
             End Try
             If frmMain.RadioButton1.Checked Then
@@ -193,8 +186,7 @@ Partial Public Class Form2
                         End If
                     End If
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox9.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox9)
                 End Try
             End If
             If frmMain.RadioButton2.Checked Then
@@ -213,8 +205,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox9.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox9)
                 End Try
             End If
             If frmMain.RadioButton3.Checked Then
@@ -233,8 +224,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox9.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox9)
                 End Try
             End If
             If frmMain.RadioButton4.Checked Then
@@ -253,8 +243,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox9.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox9)
                 End Try
             End If
             If frmMain.RadioButton12.Checked Then
@@ -273,8 +262,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox9.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox9)
                 End Try
             End If
 
@@ -311,8 +299,7 @@ Partial Public Class Form2
             Try
                 frmMain.Label6.Text = CInt(TextBox1.Text) 'Total School Days
             Catch ex As Exception
-                System.Windows.Forms.MessageBox.Show("Total school days must be a number.")
-                CheckBox10.Checked = False
+                DaysNotConverted("Total school days must be a number.", CheckBox10)
                 Exit Sub
             End Try
             If frmMain.RadioButton1.Checked Then
@@ -334,8 +321,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox10.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox10)
                 End Try
             End If
 
@@ -355,8 +341,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox10.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox10)
                 End Try
 
             End If
@@ -376,8 +361,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox10.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox10)
                 End Try
             End If
             If frmMain.RadioButton4.Checked Then
@@ -396,8 +380,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox10.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox10)
                 End Try
             End If
             If frmMain.RadioButton12.Checked Then
@@ -416,8 +399,7 @@ Partial Public Class Form2
                     End If
 
                 Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show("The days could not be converted to a mark.")
-                    CheckBox10.Checked = False
+                    DaysNotConverted("The days could not be converted to a mark.", CheckBox10)
                 End Try
             End If
 
@@ -443,4 +425,11 @@ Partial Public Class Form2
         End If
     End Sub
 
+    ''' <summary>
+    ''' Tells the user why the days were not converted and unticks the box, which keeps its days.
+    ''' </summary>
+    Private Sub DaysNotConverted(ByVal message As String, ByVal box As CheckBox)
+        System.Windows.Forms.MessageBox.Show(message)
+        box.Checked = False
+    End Sub
 End Class
