@@ -63,6 +63,15 @@ Public Class StudentTests
                    marks.TextBox1.Text = "50"
                    marks.CheckBox7.Checked = True
                    Assert.Equal("74", marks.gta.Text)
+                   ' A rescaled subject unticked after a term change gets its own mark back, and
+                   ' the other term's mark stays.
+                   marks.eta.Text = "30"
+                   Dim english As String = marks.etb.Text
+                   marks.CheckBox2.Checked = True
+                   main.RadioButton2.Checked = True
+                   marks.CheckBox2.Checked = False
+                   Assert.Equal({"30", english}, {marks.eta.Text, marks.etb.Text})
+                   main.RadioButton1.Checked = True
                    ' 45 of 90 days attended, as a mark out of 100.
                    marks.TextBox1.Text = "90"
                    marks.hta.Text = "45"
@@ -79,7 +88,7 @@ Public Class StudentTests
                    marks.ButtoSAVE.PerformClick()
 
                    Assert.True(marks.IsDisposed)
-                   Assert.Equal({45D, 74D, 50D, 0D}, {Pupil(1)("mta"), Pupil(1)("gta"), Pupil(1)("hta"), Pupil(1)("eta")})
+                   Assert.Equal({45D, 74D, 50D, 30D}, {Pupil(1)("mta"), Pupil(1)("gta"), Pupil(1)("hta"), Pupil(1)("eta")})
                End Sub)
     End Sub
 
